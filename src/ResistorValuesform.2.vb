@@ -47,7 +47,7 @@ Partial Public Class ResistorValuesform
     ''' displayed, so one of the Load methods must run before that. Later field changes do not reach
     ''' the boxes of this instance.
     ''' </summary>
-    Private Sub ResistorValuesform_Shown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Shown
+    Public Sub ResistorValuesform_Shown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Shown
 
         ' Both sensitivities of a channel use the same ratio Rup/(Rup+Rlo), each scaled by that
         ' resistor's own tolerance. With the channel 3 defaults, 1020/(1020+412) = 0.712, and

@@ -302,7 +302,7 @@ Partial Public Class ResistorValuesform
 	''' the checkboxes directly, so an unapplied checkbox change is saved while unapplied resistor
 	''' edits are not.
 	''' </summary>
-	Public Sub StoreCurrentResistorValues(ByVal SaveArray As D3375.LTC3375PersistentData)
+	Public Sub StoreCurrentResistorValues(ByVal SaveArray As D3375.OBDEREN3375PersistentData)
 		SaveArray.RupB1 = RupB1
 		SaveArray.RloB1 = RloB1
 		SaveArray.RupB2 = RupB2

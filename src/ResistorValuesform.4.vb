@@ -3,10 +3,6 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class ResistorValuesform
     Inherits System.Windows.Forms.Form
 
-    ' DEFAULT RESISTOR VALUES
-    Private Const RupB7def As Single = 422.0
-    Private Const RupB8def As Single = 280.0
-
     ''' <summary>
     ''' Update controls on the form when changing the status of
     ''' the Slave7 checkbox.
