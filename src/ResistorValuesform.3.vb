@@ -17,9 +17,8 @@ Partial Public Class ResistorValuesform
 		errorcheckresrange7()
 		errorcheckresrange8()
 		
-		' CSng throws InvalidCastException on blank or non-numeric text. Values are stored one at
-		' a time, so a failure partway leaves the earlier outputs already updated and skips the
-		' VOUT refresh.
+		' The checks above have put the value in force back into every field that was refused, so
+		' each field now holds a number and every output's valid edits take effect.
 		RupB1 = CSng(RupB1val.Text)
 		RloB1 = CSng(RloB1val.Text)
 		RupB2 = CSng(RupB2val.Text)
@@ -63,8 +62,8 @@ Partial Public Class ResistorValuesform
 		Slave8 = CheckSlave8.Checked
 		
 		
-		' The output multiplier is Rup/Rlo + 1. For example, 1020/412 + 1 = 3.4757. These are
-		' Single values, so Rlo = 0 gives Infinity rather than an exception, and 0/0 gives NaN.
+		' The output multiplier is Rup/Rlo + 1. For example, 1020/412 + 1 = 3.4757. The checks
+		' keep every Rlo above 0, so no multiplier divides by 0.
 		Vout1Mult = RupB1 / RloB1 + 1
 		Vout2Mult = RupB2 / RloB2 + 1
 		Vout3Mult = RupB3 / RloB3 + 1
@@ -120,28 +119,165 @@ Partial Public Class ResistorValuesform
 	
 	
 	Private Sub errorcheckresrange1()
+		' A resistor must be a number above 0 and a tolerance a number not below 0. A field that
+		' is not gets back the value in force, as Cancel puts it, and the user is told why.
+		Dim Value As Single
+		If Not Single.TryParse(RupB1val.Text, Value) OrElse Not (Value > 0) Then
+			RupB1val.Text = CStr(RupB1)
+			MsgBox("Output 1: Rup (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB1val.Text, Value) OrElse Not (Value > 0) Then
+			RloB1val.Text = CStr(RloB1)
+			MsgBox("Output 1: Rlo (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RupB1tol.Text, Value) OrElse Not (Value >= 0) Then
+			RupB1tol.Text = CStr(RupB1trnc)
+			MsgBox("Output 1: Rup Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB1tol.Text, Value) OrElse Not (Value >= 0) Then
+			RloB1tol.Text = CStr(RloB1trnc)
+			MsgBox("Output 1: Rlo Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
 	End Sub
 	
 	Private Sub errorcheckresrange2()
+		Dim Value As Single
+		If Not Single.TryParse(RupB2val.Text, Value) OrElse Not (Value > 0) Then
+			RupB2val.Text = CStr(RupB2)
+			MsgBox("Output 2: Rup (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB2val.Text, Value) OrElse Not (Value > 0) Then
+			RloB2val.Text = CStr(RloB2)
+			MsgBox("Output 2: Rlo (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RupB2tol.Text, Value) OrElse Not (Value >= 0) Then
+			RupB2tol.Text = CStr(RupB2trnc)
+			MsgBox("Output 2: Rup Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB2tol.Text, Value) OrElse Not (Value >= 0) Then
+			RloB2tol.Text = CStr(RloB2trnc)
+			MsgBox("Output 2: Rlo Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
 	End Sub
 	
 	Private Sub errorcheckresrange3()
+		Dim Value As Single
+		If Not Single.TryParse(RupB3val.Text, Value) OrElse Not (Value > 0) Then
+			RupB3val.Text = CStr(RupB3)
+			MsgBox("Output 3: Rup (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB3val.Text, Value) OrElse Not (Value > 0) Then
+			RloB3val.Text = CStr(RloB3)
+			MsgBox("Output 3: Rlo (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RupB3tol.Text, Value) OrElse Not (Value >= 0) Then
+			RupB3tol.Text = CStr(RupB3trnc)
+			MsgBox("Output 3: Rup Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB3tol.Text, Value) OrElse Not (Value >= 0) Then
+			RloB3tol.Text = CStr(RloB3trnc)
+			MsgBox("Output 3: Rlo Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
 	End Sub
 	
 	Private Sub errorcheckresrange4()
+		Dim Value As Single
+		If Not Single.TryParse(RupB4val.Text, Value) OrElse Not (Value > 0) Then
+			RupB4val.Text = CStr(RupB4)
+			MsgBox("Output 4: Rup (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB4val.Text, Value) OrElse Not (Value > 0) Then
+			RloB4val.Text = CStr(RloB4)
+			MsgBox("Output 4: Rlo (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RupB4tol.Text, Value) OrElse Not (Value >= 0) Then
+			RupB4tol.Text = CStr(RupB4trnc)
+			MsgBox("Output 4: Rup Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB4tol.Text, Value) OrElse Not (Value >= 0) Then
+			RloB4tol.Text = CStr(RloB4trnc)
+			MsgBox("Output 4: Rlo Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
 	End Sub
 	
 	Private Sub errorcheckresrange5()
+		Dim Value As Single
+		If Not Single.TryParse(RupB5val.Text, Value) OrElse Not (Value > 0) Then
+			RupB5val.Text = CStr(RupB5)
+			MsgBox("Output 5: Rup (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB5val.Text, Value) OrElse Not (Value > 0) Then
+			RloB5val.Text = CStr(RloB5)
+			MsgBox("Output 5: Rlo (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RupB5tol.Text, Value) OrElse Not (Value >= 0) Then
+			RupB5tol.Text = CStr(RupB5trnc)
+			MsgBox("Output 5: Rup Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB5tol.Text, Value) OrElse Not (Value >= 0) Then
+			RloB5tol.Text = CStr(RloB5trnc)
+			MsgBox("Output 5: Rlo Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
 	End Sub
 	
 	Private Sub errorcheckresrange6()
-	
+		Dim Value As Single
+		If Not Single.TryParse(RupB6val.Text, Value) OrElse Not (Value > 0) Then
+			RupB6val.Text = CStr(RupB6)
+			MsgBox("Output 6: Rup (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB6val.Text, Value) OrElse Not (Value > 0) Then
+			RloB6val.Text = CStr(RloB6)
+			MsgBox("Output 6: Rlo (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RupB6tol.Text, Value) OrElse Not (Value >= 0) Then
+			RupB6tol.Text = CStr(RupB6trnc)
+			MsgBox("Output 6: Rup Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB6tol.Text, Value) OrElse Not (Value >= 0) Then
+			RloB6tol.Text = CStr(RloB6trnc)
+			MsgBox("Output 6: Rlo Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
 	End Sub
 	
 	Private Sub errorcheckresrange7()
+		Dim Value As Single
+		If Not Single.TryParse(RupB7val.Text, Value) OrElse Not (Value > 0) Then
+			RupB7val.Text = CStr(RupB7)
+			MsgBox("Output 7: Rup (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB7val.Text, Value) OrElse Not (Value > 0) Then
+			RloB7val.Text = CStr(RloB7)
+			MsgBox("Output 7: Rlo (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RupB7tol.Text, Value) OrElse Not (Value >= 0) Then
+			RupB7tol.Text = CStr(RupB7trnc)
+			MsgBox("Output 7: Rup Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB7tol.Text, Value) OrElse Not (Value >= 0) Then
+			RloB7tol.Text = CStr(RloB7trnc)
+			MsgBox("Output 7: Rlo Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
 	End Sub
 	
 	Private Sub errorcheckresrange8()
+		Dim Value As Single
+		If Not Single.TryParse(RupB8val.Text, Value) OrElse Not (Value > 0) Then
+			RupB8val.Text = CStr(RupB8)
+			MsgBox("Output 8: Rup (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB8val.Text, Value) OrElse Not (Value > 0) Then
+			RloB8val.Text = CStr(RloB8)
+			MsgBox("Output 8: Rlo (Ohm) must be a number above 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RupB8tol.Text, Value) OrElse Not (Value >= 0) Then
+			RupB8tol.Text = CStr(RupB8trnc)
+			MsgBox("Output 8: Rup Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
+		If Not Single.TryParse(RloB8tol.Text, Value) OrElse Not (Value >= 0) Then
+			RloB8tol.Text = CStr(RloB8trnc)
+			MsgBox("Output 8: Rlo Tol (%) must be a number not below 0. The value in force is put back.", MsgBoxStyle.Exclamation)
+		End If
 	End Sub
 	
 	Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click

@@ -35,6 +35,31 @@ Public Class ResistorValuesTests
     End Sub
 
     <Test>
+    Public Sub ApplyPutsBackRefusedFieldsAndKeepsTheValidEdits()
+        Dim Dialog As ResistorValuesform = OpenDialog()
+        Dialog.RupB4val.Text = ""
+        Dialog.RloB2tol.Text = "x"
+        Dialog.RupB1val.Text = "2040"
+        Dim Closed As New List(Of Form)
+        Dim Closer As New Timer With {.Interval = 50}
+        AddHandler Closer.Tick, Sub()
+                                    For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If Not TypeOf Open Is D3375 AndAlso Not TypeOf Open Is ResistorValuesform AndAlso Not Closed.Contains(Open) Then
+                                            Closed.Add(Open)
+                                            Open.Close()
+                                        End If
+                                    Next
+                                End Sub
+        Closer.Start()
+        Dialog.cmdApply.PerformClick()
+        Closer.Stop()
+        Assert.AreEqual(2, Closed.Count)
+        Assert.AreEqual("732", Dialog.RupB4val.Text)
+        Assert.AreEqual("1", Dialog.RloB2tol.Text)
+        Assert.AreEqual("5.878", Form.Buck1VOUTBox.Text)
+    End Sub
+
+    <Test>
     Public Sub CancelPutsBackTheLastAppliedValues()
         Dim Dialog As ResistorValuesform = OpenDialog()
         Dialog.RupB1val.Text = "999"
