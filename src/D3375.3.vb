@@ -1005,8 +1005,8 @@ Partial Public Class D3375
         ' can start.
         Thread.Sleep(300)
         WriteBusy = False
-        ' A status read runs from here only when CheckReadStatus is unchecked.
-        If Not CheckReadStatus.Checked Then ReadStatButton_Click(ReadStatButton, New System.EventArgs())
+        ' A status read runs from here only when CheckReadStatus (Auto Read Enabled) is checked.
+        If CheckReadStatus.Checked Then ReadStatButton_Click(ReadStatButton, New System.EventArgs())
 
     End Sub
 

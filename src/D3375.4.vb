@@ -26,8 +26,9 @@ Partial Public Class D3375
         Buck7VOUTBox.BackColor = Color.Khaki
     End Sub
     ''' <summary>
-    ''' CheckedChanged fires whenever Checked changes, including when code sets it. Loading the
-    ''' knobs from a register value therefore also rebuilds register 8 and marks the box Khaki.
+    ''' CheckedChanged fires whenever Checked changes, including when code sets it. While a write
+    ''' loop loads the knobs from the read-back (WriteBusy), register 8 is not rebuilt from a panel
+    ''' whose phase and DAC are not loaded yet, so the write box keeps the value read.
     ''' </summary>
     Private Sub CheckBoxEN8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxEN8.CheckedChanged
         If CheckBoxEN8.Checked = True Then
@@ -35,7 +36,7 @@ Partial Public Class D3375
         Else
             CheckBoxEN8.Text = "Disabled"
         End If
-        UpdateReg8()
+        If Not WriteBusy Then UpdateReg8()
         CheckBoxEN8.BackColor = Color.Khaki
     End Sub
 
@@ -48,7 +49,7 @@ Partial Public Class D3375
         Else
             CheckBoxMode8.Text = "BURST"
         End If
-        UpdateReg8()
+        If Not WriteBusy Then UpdateReg8()
         CheckBoxMode8.BackColor = Color.Khaki
     End Sub
 

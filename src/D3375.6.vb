@@ -166,7 +166,7 @@ Partial Public Class D3375
         Else
             CheckBoxEN1.Text = "Disabled"
         End If
-        UpdateReg1()
+        If Not WriteBusy Then UpdateReg1()
         CheckBoxEN1.BackColor = Color.Khaki
     End Sub
 
@@ -176,7 +176,7 @@ Partial Public Class D3375
         Else
             CheckBoxMode1.Text = "BURST"
         End If
-        UpdateReg1()
+        If Not WriteBusy Then UpdateReg1()
         CheckBoxMode1.BackColor = Color.Khaki
     End Sub
 
@@ -206,7 +206,7 @@ Partial Public Class D3375
         Else
             CheckBoxEN2.Text = "Disabled"
         End If
-        UpdateReg2()
+        If Not WriteBusy Then UpdateReg2()
         CheckBoxEN2.BackColor = Color.Khaki
     End Sub
 
@@ -216,7 +216,7 @@ Partial Public Class D3375
         Else
             CheckBoxMode2.Text = "BURST"
         End If
-        UpdateReg2()
+        If Not WriteBusy Then UpdateReg2()
         CheckBoxMode2.BackColor = Color.Khaki
     End Sub
 
@@ -246,7 +246,7 @@ Partial Public Class D3375
         Else
             CheckBoxEN3.Text = "Disabled"
         End If
-        UpdateReg3()
+        If Not WriteBusy Then UpdateReg3()
         CheckBoxEN3.BackColor = Color.Khaki
     End Sub
 
@@ -256,7 +256,7 @@ Partial Public Class D3375
         Else
             CheckBoxMode3.Text = "BURST"
         End If
-        UpdateReg3()
+        If Not WriteBusy Then UpdateReg3()
         CheckBoxMode3.BackColor = Color.Khaki
     End Sub
 
@@ -286,7 +286,7 @@ Partial Public Class D3375
         Else
             CheckBoxEN4.Text = "Disabled"
         End If
-        UpdateReg4()
+        If Not WriteBusy Then UpdateReg4()
         CheckBoxEN4.BackColor = Color.Khaki
     End Sub
 
@@ -296,7 +296,7 @@ Partial Public Class D3375
         Else
             CheckBoxMode4.Text = "BURST"
         End If
-        UpdateReg4()
+        If Not WriteBusy Then UpdateReg4()
         CheckBoxMode4.BackColor = Color.Khaki
     End Sub
 
@@ -326,7 +326,7 @@ Partial Public Class D3375
         Else
             CheckBoxEN5.Text = "Disabled"
         End If
-        UpdateReg5()
+        If Not WriteBusy Then UpdateReg5()
         CheckBoxEN5.BackColor = Color.Khaki
     End Sub
 
@@ -336,7 +336,7 @@ Partial Public Class D3375
         Else
             CheckBoxMode5.Text = "BURST"
         End If
-        UpdateReg5()
+        If Not WriteBusy Then UpdateReg5()
         CheckBoxMode5.BackColor = Color.Khaki
     End Sub
 
@@ -366,7 +366,7 @@ Partial Public Class D3375
         Else
             CheckBoxEN6.Text = "Disabled"
         End If
-        UpdateReg6()
+        If Not WriteBusy Then UpdateReg6()
         CheckBoxEN6.BackColor = Color.Khaki
     End Sub
 
@@ -376,7 +376,7 @@ Partial Public Class D3375
         Else
             CheckBoxMode6.Text = "BURST"
         End If
-        UpdateReg6()
+        If Not WriteBusy Then UpdateReg6()
         CheckBoxMode6.BackColor = Color.Khaki
     End Sub
 
@@ -406,7 +406,7 @@ Partial Public Class D3375
         Else
             CheckBoxEN7.Text = "Disabled"
         End If
-        UpdateReg7()
+        If Not WriteBusy Then UpdateReg7()
         CheckBoxEN7.BackColor = Color.Khaki
     End Sub
 
@@ -416,7 +416,7 @@ Partial Public Class D3375
         Else
             CheckBoxMode7.Text = "BURST"
         End If
-        UpdateReg7()
+        If Not WriteBusy Then UpdateReg7()
         CheckBoxMode7.BackColor = Color.Khaki
     End Sub
 
@@ -446,7 +446,7 @@ Partial Public Class D3375
         Else
             CheckBoxResetAll.Text = "LO"
         End If
-        UpdateReg0()
+        If Not WriteBusy Then UpdateReg0()
         CheckBoxResetAll.BackColor = Color.Khaki
     End Sub
 
@@ -456,7 +456,7 @@ Partial Public Class D3375
         Else
             CheckIgnoreEN.Text = "USE"
         End If
-        UpdateReg0()
+        If Not WriteBusy Then UpdateReg0()
         CheckIgnoreEN.BackColor = Color.Khaki
     End Sub
 
@@ -476,7 +476,7 @@ Partial Public Class D3375
         Else
             CheckSlowEdge.Text = "FAST"
         End If
-        UpdateReg0()
+        If Not WriteBusy Then UpdateReg0()
         CheckSlowEdge.BackColor = Color.Khaki
     End Sub
 
@@ -486,7 +486,7 @@ Partial Public Class D3375
         Else
             CheckReadTemp.Text = "OFF"
         End If
-        UpdateReg0()
+        If Not WriteBusy Then UpdateReg0()
         CheckReadTemp.BackColor = Color.Khaki
     End Sub
 

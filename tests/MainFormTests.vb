@@ -44,8 +44,7 @@ Public Class MainFormTests
     End Sub
 
     <Test>
-    Public Sub UpdateAllWritesEveryRegisterFromThePanelsAndReadsStatusWithoutAutoRead()
-        Form.CheckReadStatus.Checked = False
+    Public Sub UpdateAllWritesEveryRegisterFromThePanelsAndReadsStatusUnderAutoRead()
         Click(Form.RadioTemp40)
         Form.CheckBoxEN8.Checked = True
         Form.CheckIRQBUV2.Checked = True
@@ -57,6 +56,11 @@ Public Class MainFormTests
         Assert.AreEqual(&H2, Chip.Registers(&HB))
         Assert.AreEqual("80", Form.PGOODStatBox.Text)
         Assert.AreEqual("PG8 HI", Form.LabelPG8.Text)
+        Form.CheckReadStatus.Checked = False
+        Form.CheckBoxEN1.Checked = True
+        Form.UpdateButton.PerformClick()
+        Assert.AreEqual(&H8C, Chip.Registers(1))
+        Assert.AreEqual("80", Form.PGOODStatBox.Text)
     End Sub
 
     <Test>

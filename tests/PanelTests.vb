@@ -41,19 +41,26 @@ Public Class PanelTests
     <Test>
     Public Sub WriteWithStopUnderResetAllPutsTheChipAndThePanelsBackToDefaults()
         Form.CheckBoxEN1.Checked = True
+        Click(Form.RadioPhase1_90)
+        Click(Form.RadioTemp55)
         Form.WriteStopButton.PerformClick()
-        Assert.AreEqual(&H8C, Chip.Registers(1))
+        Assert.AreEqual(&H9C, Chip.Registers(1))
         Chip.Registers(9) = &HF
         Form.CheckBoxResetAll.Checked = True
         Assert.AreEqual("HI", Form.CheckBoxResetAll.Text)
-        Assert.AreEqual("80", Form.GlobalWriteBox.Text)
+        Assert.AreEqual("C0", Form.GlobalWriteBox.Text)
         Form.WriteStopButton.PerformClick()
         CollectionAssert.AreEqual(Chip3375.Defaults, Chip.Registers.Take(12))
         Assert.IsFalse(Form.CheckBoxResetAll.Checked)
         Assert.AreEqual("LO", Form.CheckBoxResetAll.Text)
         Assert.IsFalse(Form.CheckBoxEN1.Checked)
         Assert.AreEqual("0C", Form.Buck1WriteBox.Text)
+        Assert.IsTrue(Form.RadioPhase1_0.Checked)
+        Assert.AreEqual("00", Form.GlobalWriteBox.Text)
+        Assert.IsTrue(Form.RadioTemp15.Checked)
         Assert.AreEqual("FF", Form.RSTBReadBox.Text)
+        Form.WriteStopButton.PerformClick()
+        CollectionAssert.AreEqual(Chip3375.Defaults, Chip.Registers.Take(12))
     End Sub
 
     <Test>
