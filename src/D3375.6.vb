@@ -460,13 +460,13 @@ Partial Public Class D3375
         CheckIgnoreEN.BackColor = Color.Khaki
     End Sub
 
-    Private Sub Check1kPD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Check1kPD.Click
+    Private Sub Check1kPD_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Check1kPD.CheckedChanged
         If Check1kPD.Checked = True Then
             Check1kPD.Text = "ON"
         Else
             Check1kPD.Text = "OFF"
         End If
-        UpdateReg0()
+        If Not WriteBusy Then UpdateReg0()
         Check1kPD.BackColor = Color.Khaki
     End Sub
 

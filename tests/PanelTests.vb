@@ -43,12 +43,13 @@ Public Class PanelTests
         Form.CheckBoxEN1.Checked = True
         Click(Form.RadioPhase1_90)
         Click(Form.RadioTemp55)
+        Click(Form.Check1kPD)
         Form.WriteStopButton.PerformClick()
         Assert.AreEqual(&H9C, Chip.Registers(1))
         Chip.Registers(9) = &HF
         Form.CheckBoxResetAll.Checked = True
         Assert.AreEqual("HI", Form.CheckBoxResetAll.Text)
-        Assert.AreEqual("C0", Form.GlobalWriteBox.Text)
+        Assert.AreEqual("C8", Form.GlobalWriteBox.Text)
         Form.WriteStopButton.PerformClick()
         CollectionAssert.AreEqual(Chip3375.Defaults, Chip.Registers.Take(12))
         Assert.IsFalse(Form.CheckBoxResetAll.Checked)
@@ -58,6 +59,7 @@ Public Class PanelTests
         Assert.IsTrue(Form.RadioPhase1_0.Checked)
         Assert.AreEqual("00", Form.GlobalWriteBox.Text)
         Assert.IsTrue(Form.RadioTemp15.Checked)
+        Assert.AreEqual("OFF", Form.Check1kPD.Text)
         Assert.AreEqual("FF", Form.RSTBReadBox.Text)
         Form.WriteStopButton.PerformClick()
         CollectionAssert.AreEqual(Chip3375.Defaults, Chip.Registers.Take(12))
