@@ -343,67 +343,67 @@ Partial Public Class ResistorValuesform
 		Select Case TabControl1.SelectedIndex
 			Case 0
 				
-				RupB1val.Text = CStr(1020)
+				RupB1val.Text = CStr(RupB1def)
 				RloB1val.Text = CStr(RloB1def)
-				RupB1tol.Text = CStr(1)
-				RloB1tol.Text = CStr(1)
+				RupB1tol.Text = CStr(RupB1deftol)
+				RloB1tol.Text = CStr(RloB1deftol)
 				
 			Case 1
 				
 				RupB2val.Text = CStr(RupB2def)
 				RloB2val.Text = CStr(RloB2def)
-				RupB2tol.Text = CStr(1)
-				RloB2tol.Text = CStr(1)
+				RupB2tol.Text = CStr(RupB2deftol)
+				RloB2tol.Text = CStr(RloB2deftol)
 				' Unchecking raises CheckSlave2_CheckedChanged, which re-enables the fields that
 				' following had locked.
 				CheckSlave2.Checked = False
 				
 			Case 2
 				
-				RupB3val.Text = CStr(1020)
-				RloB3val.Text = CStr(412)
-				RupB3tol.Text = CStr(1)
-				RloB3tol.Text = CStr(1)
+				RupB3val.Text = CStr(RupB3def)
+				RloB3val.Text = CStr(RloB3def)
+				RupB3tol.Text = CStr(RupB3deftol)
+				RloB3tol.Text = CStr(RloB3deftol)
 				CheckSlave3.Checked = False
 				
 			Case 3
 				
-				RupB4val.Text = CStr(732)
-				RloB4val.Text = CStr(412)
-				RupB4tol.Text = CStr(1)
-				RloB4tol.Text = CStr(1)
+				RupB4val.Text = CStr(RupB4def)
+				RloB4val.Text = CStr(RloB4def)
+				RupB4tol.Text = CStr(RupB4deftol)
+				RloB4tol.Text = CStr(RloB4deftol)
 				CheckSlave4.Checked = False
 				
 			Case 4
 				
-				RupB5val.Text = CStr(649)
-				RloB5val.Text = CStr(432)
-				RupB5tol.Text = CStr(1)
-				RloB5tol.Text = CStr(1)
+				RupB5val.Text = CStr(RupB5def)
+				RloB5val.Text = CStr(RloB5def)
+				RupB5tol.Text = CStr(RupB5deftol)
+				RloB5tol.Text = CStr(RloB5deftol)
 				CheckSlave5.Checked = False
 				
 			Case 5
 				
 				RupB6val.Text = CStr(RupB6def)
-				RloB6val.Text = CStr(432)
-				RupB6tol.Text = CStr(1)
-				RloB6tol.Text = CStr(1)
+				RloB6val.Text = CStr(RloB6def)
+				RupB6tol.Text = CStr(RupB6deftol)
+				RloB6tol.Text = CStr(RloB6deftol)
 				CheckSlave6.Checked = False
 				
 			Case 6
 				
 				RupB7val.Text = CStr(RupB7def)
-				RloB7val.Text = CStr(649)
-				RupB7tol.Text = CStr(1)
-				RloB7tol.Text = CStr(1)
+				RloB7val.Text = CStr(RloB7def)
+				RupB7tol.Text = CStr(RupB7deftol)
+				RloB7tol.Text = CStr(RloB7deftol)
 				CheckSlave7.Checked = False
 				
 			Case 7
 				
 				RupB8val.Text = CStr(RupB8def)
-				RloB8val.Text = CStr(732)
-				RupB8tol.Text = CStr(1)
-				RloB8tol.Text = CStr(1)
+				RloB8val.Text = CStr(RloB8def)
+				RupB8tol.Text = CStr(RupB8deftol)
+				RloB8tol.Text = CStr(RloB8deftol)
 				CheckSlave8.Checked = False
 				
 		End Select
@@ -488,10 +488,8 @@ Partial Public Class ResistorValuesform
 		If CheckSlave2.Checked Then
 			RupB2val.Text = CStr(RupB2def)
 			RloB2val.Text = CStr(RloB2def)
-			' 1.0# is a Double literal. CStr shows it as "1", matching the text written by
-			' RestoreRdefaults.
-			RupB2tol.Text = CStr(1.0#)
-			RloB2tol.Text = CStr(1.0#)
+			RupB2tol.Text = CStr(RupB2deftol)
+			RloB2tol.Text = CStr(RloB2deftol)
 			
 			RupB2val.Enabled = False
 			RupB2tol.Enabled = False
@@ -511,10 +509,10 @@ Partial Public Class ResistorValuesform
 	
 	Private Sub CheckSlave3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckSlave3.CheckedChanged
 		If CheckSlave3.Checked Then
-			RupB3val.Text = CStr(1020)
-			RloB3val.Text = CStr(412)
-			RupB3tol.Text = CStr(1.0#)
-			RloB3tol.Text = CStr(1.0#)
+			RupB3val.Text = CStr(RupB3def)
+			RloB3val.Text = CStr(RloB3def)
+			RupB3tol.Text = CStr(RupB3deftol)
+			RloB3tol.Text = CStr(RloB3deftol)
 			
 			RupB3val.Enabled = False
 			RupB3tol.Enabled = False
@@ -533,10 +531,10 @@ Partial Public Class ResistorValuesform
 	
 	Private Sub CheckSlave4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckSlave4.CheckedChanged
 		If CheckSlave4.Checked Then
-			RupB4val.Text = CStr(732)
-			RloB4val.Text = CStr(412)
-			RupB4tol.Text = CStr(1.0#)
-			RloB4tol.Text = CStr(1.0#)
+			RupB4val.Text = CStr(RupB4def)
+			RloB4val.Text = CStr(RloB4def)
+			RupB4tol.Text = CStr(RupB4deftol)
+			RloB4tol.Text = CStr(RloB4deftol)
 			
 			RupB4val.Enabled = False
 			RupB4tol.Enabled = False
@@ -555,10 +553,10 @@ Partial Public Class ResistorValuesform
 	
 	Private Sub CheckSlave5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckSlave5.CheckedChanged
 		If CheckSlave5.Checked Then
-			RupB5val.Text = CStr(649)
-			RloB5val.Text = CStr(432)
-			RupB5tol.Text = CStr(1.0#)
-			RloB5tol.Text = CStr(1.0#)
+			RupB5val.Text = CStr(RupB5def)
+			RloB5val.Text = CStr(RloB5def)
+			RupB5tol.Text = CStr(RupB5deftol)
+			RloB5tol.Text = CStr(RloB5deftol)
 			
 			RupB5val.Enabled = False
 			RupB5tol.Enabled = False
@@ -578,9 +576,9 @@ Partial Public Class ResistorValuesform
 	Private Sub CheckSlave6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckSlave6.CheckedChanged
 		If CheckSlave6.Checked Then
 			RupB6val.Text = CStr(RupB6def)
-			RloB6val.Text = CStr(432)
-			RupB6tol.Text = CStr(1.0#)
-			RloB6tol.Text = CStr(1.0#)
+			RloB6val.Text = CStr(RloB6def)
+			RupB6tol.Text = CStr(RupB6deftol)
+			RloB6tol.Text = CStr(RloB6deftol)
 			
 			RupB6val.Enabled = False
 			RupB6tol.Enabled = False

@@ -9,11 +9,12 @@ Partial Public Class ResistorValuesform
     ''' </summary>
     Private Sub CheckSlave7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckSlave7.CheckedChanged
         If CheckSlave7.Checked Then
-            ' CStr formats by the current culture, so 422.0 shows as "422" and 1.0F as "1".
+            ' CStr formats by the current culture, so the default 422 shows as "422" and a tolerance
+            ' of 1 as "1".
             RupB7val.Text = CStr(RupB7def)
-            RloB7val.Text = CStr(649.0F)
-            RupB7tol.Text = CStr(1.0F)
-            RloB7tol.Text = CStr(1.0F)
+            RloB7val.Text = CStr(RloB7def)
+            RupB7tol.Text = CStr(RupB7deftol)
+            RloB7tol.Text = CStr(RloB7deftol)
             RupB7val.Enabled = False
             RupB7tol.Enabled = False
             RloB7val.Enabled = False
@@ -38,9 +39,9 @@ Partial Public Class ResistorValuesform
         ' changing either.
         If CheckSlave8.Checked Then
             RupB8val.Text = CStr(RupB8def)
-            RloB8val.Text = CStr(732.0F)
-            RupB8tol.Text = CStr(1.0F)
-            RloB8tol.Text = CStr(1.0F)
+            RloB8val.Text = CStr(RloB8def)
+            RupB8tol.Text = CStr(RupB8deftol)
+            RloB8tol.Text = CStr(RloB8deftol)
             RupB8val.Enabled = False
             RupB8tol.Enabled = False
             RloB8val.Enabled = False

@@ -177,47 +177,47 @@ Partial Public Class ResistorValuesform
     ''' too, or it keeps whatever value it held before.
     ''' </summary>
     Public Sub LoadDefaultResistorValues()
-        RupB1 = 1020
+        RupB1 = RupB1def
         RloB1 = RloB1def
         RupB2 = RupB2def
         RloB2 = RloB2def
-        RupB3 = 1020
-        RloB3 = 412
-        RupB4 = 732
-        RloB4 = 412
-        RupB5 = 649
-        RloB5 = 432
+        RupB3 = RupB3def
+        RloB3 = RloB3def
+        RupB4 = RupB4def
+        RloB4 = RloB4def
+        RupB5 = RupB5def
+        RloB5 = RloB5def
         RupB6 = RupB6def
-        RloB6 = 432
+        RloB6 = RloB6def
         RupB7 = RupB7def
-        RloB7 = 649
+        RloB7 = RloB7def
         RupB8 = RupB8def
-        RloB8 = 732
+        RloB8 = RloB8def
         ' With every tolerance at 1, each sum equals 2*Rup/(Rup+Rlo). For channel 4, 732/1144
         ' gives 0.64 per resistor and 1.28 summed.
-        RupB1trnc = 1
-        RloB1trnc = 1
-        RupB2trnc = 1
-        RloB2trnc = 1
-        RupB3trnc = 1
-        RloB3trnc = 1
-        RupB4trnc = 1
-        RloB4trnc = 1
-        RupB5trnc = 1
-        RloB5trnc = 1
-        RupB6trnc = 1
-        RloB6trnc = 1
-        RupB7trnc = 1
-        RloB7trnc = 1
-        RupB8trnc = 1
-        RloB8trnc = 1
+        RupB1trnc = RupB1deftol
+        RloB1trnc = RloB1deftol
+        RupB2trnc = RupB2deftol
+        RloB2trnc = RloB2deftol
+        RupB3trnc = RupB3deftol
+        RloB3trnc = RloB3deftol
+        RupB4trnc = RupB4deftol
+        RloB4trnc = RloB4deftol
+        RupB5trnc = RupB5deftol
+        RloB5trnc = RloB5deftol
+        RupB6trnc = RupB6deftol
+        RloB6trnc = RloB6deftol
+        RupB7trnc = RupB7deftol
+        RloB7trnc = RloB7deftol
+        RupB8trnc = RupB8deftol
+        RloB8trnc = RloB8deftol
         ' All channels start independent, with none working as a follower.
-        Slave2 = False
-        Slave3 = False
-        Slave4 = False
-        Slave5 = False
-        Slave6 = False
-        Slave7 = False
-        Slave8 = False
+        Slave2 = Slave2def
+        Slave3 = Slave3def
+        Slave4 = Slave4def
+        Slave5 = Slave5def
+        Slave6 = Slave6def
+        Slave7 = Slave7def
+        Slave8 = Slave8def
     End Sub
 End Class
