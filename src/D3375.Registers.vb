@@ -11,19 +11,19 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub Update5Knobs()
 
-        Dim DAC As Byte
+        Dim Buck5Byte As Byte
 
         ' The text is read as hex. Anything above FF does not fit in a Byte and the conversion
         ' throws, so the box must hold at most two hex digits.
-        DAC = Val("&H" & Buck5WriteBox.Text)
+        Buck5Byte = Val("&H" & Buck5WriteBox.Text)
 
-        If ((DAC And &H80) = &H80) Then
+        If ((Buck5Byte And &H80) = &H80) Then
             CheckBoxEN5.Checked = True
         Else
             CheckBoxEN5.Checked = False
         End If
 
-        If ((DAC And &H40) = &H40) Then
+        If ((Buck5Byte And &H40) = &H40) Then
             CheckBoxMode5.Checked = True
         Else
             CheckBoxMode5.Checked = False
@@ -31,11 +31,11 @@ Partial Public Class D3375
 
         ' Phase bits 5-4 map 11 to 270, 10 to 180, 01 to 90 and 00 to 0. These match the amounts
         ' UpdateReg5 adds.
-        If ((DAC And &H30) = &H30) Then
+        If ((Buck5Byte And &H30) = &H30) Then
             RadioPhase5_270.Checked = True
-        ElseIf ((DAC And &H30) = &H20) Then
+        ElseIf ((Buck5Byte And &H30) = &H20) Then
             RadioPhase5_180.Checked = True
-        ElseIf ((DAC And &H30) = &H10) Then
+        ElseIf ((Buck5Byte And &H30) = &H10) Then
             RadioPhase5_90.Checked = True
         Else
             RadioPhase5_0.Checked = True
@@ -43,7 +43,7 @@ Partial Public Class D3375
 
         ' The slider holds the code negated, so its range must span -15 through 0. Every later
         ' read of the slider takes Abs to undo the sign.
-        Buck5DACSlider.Value = -Val(DAC And &HF)
+        Buck5DACSlider.Value = -Val(Buck5Byte And &HF)
 
         Dim Temp5 As Single
 
@@ -67,33 +67,33 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub Update6Knobs()
 
-        Dim DAC As Byte
+        Dim Buck6Byte As Byte
 
-        DAC = Val("&H" & Buck6WriteBox.Text)
+        Buck6Byte = Val("&H" & Buck6WriteBox.Text)
 
-        If ((DAC And &H80) = &H80) Then
+        If ((Buck6Byte And &H80) = &H80) Then
             CheckBoxEN6.Checked = True
         Else
             CheckBoxEN6.Checked = False
         End If
 
-        If ((DAC And &H40) = &H40) Then
+        If ((Buck6Byte And &H40) = &H40) Then
             CheckBoxMode6.Checked = True
         Else
             CheckBoxMode6.Checked = False
         End If
 
-        If ((DAC And &H30) = &H30) Then
+        If ((Buck6Byte And &H30) = &H30) Then
             RadioPhase6_270.Checked = True
-        ElseIf ((DAC And &H30) = &H20) Then
+        ElseIf ((Buck6Byte And &H30) = &H20) Then
             RadioPhase6_180.Checked = True
-        ElseIf ((DAC And &H30) = &H10) Then
+        ElseIf ((Buck6Byte And &H30) = &H10) Then
             RadioPhase6_90.Checked = True
         Else
             RadioPhase6_0.Checked = True
         End If
 
-        Buck6DACSlider.Value = -Val(DAC And &HF)
+        Buck6DACSlider.Value = -Val(Buck6Byte And &HF)
 
         Dim Temp6 As Single
 
@@ -112,33 +112,33 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub Update7Knobs()
 
-        Dim DAC As Byte
+        Dim Buck7Byte As Byte
 
-        DAC = Val("&H" & Buck7WriteBox.Text)
+        Buck7Byte = Val("&H" & Buck7WriteBox.Text)
 
-        If ((DAC And &H80) = &H80) Then
+        If ((Buck7Byte And &H80) = &H80) Then
             CheckBoxEN7.Checked = True
         Else
             CheckBoxEN7.Checked = False
         End If
 
-        If ((DAC And &H40) = &H40) Then
+        If ((Buck7Byte And &H40) = &H40) Then
             CheckBoxMode7.Checked = True
         Else
             CheckBoxMode7.Checked = False
         End If
 
-        If ((DAC And &H30) = &H30) Then
+        If ((Buck7Byte And &H30) = &H30) Then
             RadioPhase7_270.Checked = True
-        ElseIf ((DAC And &H30) = &H20) Then
+        ElseIf ((Buck7Byte And &H30) = &H20) Then
             RadioPhase7_180.Checked = True
-        ElseIf ((DAC And &H30) = &H10) Then
+        ElseIf ((Buck7Byte And &H30) = &H10) Then
             RadioPhase7_90.Checked = True
         Else
             RadioPhase7_0.Checked = True
         End If
 
-        Buck7DACSlider.Value = -Val(DAC And &HF)
+        Buck7DACSlider.Value = -Val(Buck7Byte And &HF)
 
         Dim Temp7 As Single
 
@@ -157,33 +157,33 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub Update8Knobs()
 
-        Dim DAC As Byte
+        Dim Buck8Byte As Byte
 
-        DAC = Val("&H" & Buck8WriteBox.Text)
+        Buck8Byte = Val("&H" & Buck8WriteBox.Text)
 
-        If ((DAC And &H80) = &H80) Then
+        If ((Buck8Byte And &H80) = &H80) Then
             CheckBoxEN8.Checked = True
         Else
             CheckBoxEN8.Checked = False
         End If
 
-        If ((DAC And &H40) = &H40) Then
+        If ((Buck8Byte And &H40) = &H40) Then
             CheckBoxMode8.Checked = True
         Else
             CheckBoxMode8.Checked = False
         End If
 
-        If ((DAC And &H30) = &H30) Then
+        If ((Buck8Byte And &H30) = &H30) Then
             RadioPhase8_270.Checked = True
-        ElseIf ((DAC And &H30) = &H20) Then
+        ElseIf ((Buck8Byte And &H30) = &H20) Then
             RadioPhase8_180.Checked = True
-        ElseIf ((DAC And &H30) = &H10) Then
+        ElseIf ((Buck8Byte And &H30) = &H10) Then
             RadioPhase8_90.Checked = True
         Else
             RadioPhase8_0.Checked = True
         End If
 
-        Buck8DACSlider.Value = -Val(DAC And &HF)
+        Buck8DACSlider.Value = -Val(Buck8Byte And &HF)
 
         Dim Temp8 As Single
 
@@ -390,48 +390,48 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub UpdateReg0()
 
-        Dim DAC As Integer
+        Dim GlobalByte As Integer
 
         If CheckBoxResetAll.Checked Then
-            DAC = &H80
+            GlobalByte = &H80
         Else
-            DAC = &H0
+            GlobalByte = &H0
         End If
 
         ' The fields never overlap, so adding them equals OR-ing them. For example, reset all, 55
         ' and slow edge give &H80 + &H40 + &H4 = C4.
         If CheckIgnoreEN.Checked Then
-            DAC = DAC + &H10
+            GlobalByte = GlobalByte + &H10
         End If
 
         ' When none of 40, 55 or 65 is selected, the temperature bits stay 00.
         If RadioTemp40.Checked Then
-            DAC = DAC + &H20
+            GlobalByte = GlobalByte + &H20
         ElseIf RadioTemp55.Checked Then
-            DAC = DAC + &H40
+            GlobalByte = GlobalByte + &H40
         ElseIf RadioTemp65.Checked Then
-            DAC = DAC + &H60
+            GlobalByte = GlobalByte + &H60
         End If
 
 
         If Check1kPD.Checked Then
-            DAC = DAC + &H8
+            GlobalByte = GlobalByte + &H8
         End If
 
         If CheckSlowEdge.Checked Then
-            DAC = DAC + &H4
+            GlobalByte = GlobalByte + &H4
         End If
 
         If CheckReadTemp.Checked Then
-            DAC = DAC + &H2
+            GlobalByte = GlobalByte + &H2
         End If
 
         ' Hex adds no leading zero, so values below &H10 are padded to keep two digits. For
         ' example, 5 becomes "05".
-        If (DAC < &H10) Then
-            GlobalNew = "0" & Hex(DAC)
+        If (GlobalByte < &H10) Then
+            GlobalNew = "0" & Hex(GlobalByte)
         Else
-            GlobalNew = Hex(DAC)
+            GlobalNew = Hex(GlobalByte)
         End If
 
 
@@ -447,25 +447,25 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub UpdateReg1()
 
-        Dim DAC As Integer
+        Dim Buck1Byte As Integer
 
         If CheckBoxEN1.Checked Then
-            DAC = &H80
+            Buck1Byte = &H80
         Else
-            DAC = &H0
+            Buck1Byte = &H0
         End If
 
         If CheckBoxMode1.Checked Then
-            DAC = DAC + &H40
+            Buck1Byte = Buck1Byte + &H40
         End If
 
         ' When the 0 option is selected, or no option is, the phase bits stay 00.
         If RadioPhase1_90.Checked Then
-            DAC = DAC + &H10
+            Buck1Byte = Buck1Byte + &H10
         ElseIf RadioPhase1_180.Checked Then
-            DAC = DAC + &H20
+            Buck1Byte = Buck1Byte + &H20
         ElseIf RadioPhase1_270.Checked Then
-            DAC = DAC + &H30
+            Buck1Byte = Buck1Byte + &H30
         End If
 
         Dim Temp1 As Integer
@@ -474,12 +474,12 @@ Partial Public Class D3375
 
         ' The code must stay within 0-15. A larger slider magnitude would carry into the phase and
         ' mode bits and could push the byte past FF, giving three hex digits.
-        DAC = DAC + Temp1
+        Buck1Byte = Buck1Byte + Temp1
 
-        If (DAC < &H10) Then
-            Buck1New = "0" & Hex(DAC)
+        If (Buck1Byte < &H10) Then
+            Buck1New = "0" & Hex(Buck1Byte)
         Else
-            Buck1New = Hex(DAC)
+            Buck1New = Hex(Buck1Byte)
         End If
 
 
@@ -494,36 +494,36 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub UpdateReg2()
 
-        Dim DAC As Integer
+        Dim Buck2Byte As Integer
 
         If CheckBoxEN2.Checked Then
-            DAC = &H80
+            Buck2Byte = &H80
         Else
-            DAC = &H0
+            Buck2Byte = &H0
         End If
 
         If CheckBoxMode2.Checked Then
-            DAC = DAC + &H40
+            Buck2Byte = Buck2Byte + &H40
         End If
 
         If RadioPhase2_90.Checked Then
-            DAC = DAC + &H10
+            Buck2Byte = Buck2Byte + &H10
         ElseIf RadioPhase2_180.Checked Then
-            DAC = DAC + &H20
+            Buck2Byte = Buck2Byte + &H20
         ElseIf RadioPhase2_270.Checked Then
-            DAC = DAC + &H30
+            Buck2Byte = Buck2Byte + &H30
         End If
 
         Dim Temp2 As Integer
 
         Temp2 = Abs(Buck2DACSlider.Value)
 
-        DAC = DAC + Temp2
+        Buck2Byte = Buck2Byte + Temp2
 
-        If (DAC < &H10) Then
-            Buck2New = "0" & Hex(DAC)
+        If (Buck2Byte < &H10) Then
+            Buck2New = "0" & Hex(Buck2Byte)
         Else
-            Buck2New = Hex(DAC)
+            Buck2New = Hex(Buck2Byte)
         End If
 
 
@@ -538,36 +538,36 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub UpdateReg3()
 
-        Dim DAC As Integer
+        Dim Buck3Byte As Integer
 
         If CheckBoxEN3.Checked Then
-            DAC = &H80
+            Buck3Byte = &H80
         Else
-            DAC = &H0
+            Buck3Byte = &H0
         End If
 
         If CheckBoxMode3.Checked Then
-            DAC = DAC + &H40
+            Buck3Byte = Buck3Byte + &H40
         End If
 
         If RadioPhase3_90.Checked Then
-            DAC = DAC + &H10
+            Buck3Byte = Buck3Byte + &H10
         ElseIf RadioPhase3_180.Checked Then
-            DAC = DAC + &H20
+            Buck3Byte = Buck3Byte + &H20
         ElseIf RadioPhase3_270.Checked Then
-            DAC = DAC + &H30
+            Buck3Byte = Buck3Byte + &H30
         End If
 
         Dim Temp3 As Integer
 
         Temp3 = Abs(Buck3DACSlider.Value)
 
-        DAC = DAC + Temp3
+        Buck3Byte = Buck3Byte + Temp3
 
-        If (DAC < &H10) Then
-            Buck3New = "0" & Hex(DAC)
+        If (Buck3Byte < &H10) Then
+            Buck3New = "0" & Hex(Buck3Byte)
         Else
-            Buck3New = Hex(DAC)
+            Buck3New = Hex(Buck3Byte)
         End If
 
 
@@ -582,36 +582,36 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub UpdateReg4()
 
-        Dim DAC As Integer
+        Dim Buck4Byte As Integer
 
         If CheckBoxEN4.Checked Then
-            DAC = &H80
+            Buck4Byte = &H80
         Else
-            DAC = &H0
+            Buck4Byte = &H0
         End If
 
         If CheckBoxMode4.Checked Then
-            DAC = DAC + &H40
+            Buck4Byte = Buck4Byte + &H40
         End If
 
         If RadioPhase4_90.Checked Then
-            DAC = DAC + &H10
+            Buck4Byte = Buck4Byte + &H10
         ElseIf RadioPhase4_180.Checked Then
-            DAC = DAC + &H20
+            Buck4Byte = Buck4Byte + &H20
         ElseIf RadioPhase4_270.Checked Then
-            DAC = DAC + &H30
+            Buck4Byte = Buck4Byte + &H30
         End If
 
         Dim Temp4 As Integer
 
         Temp4 = Abs(Buck4DACSlider.Value)
 
-        DAC = DAC + Temp4
+        Buck4Byte = Buck4Byte + Temp4
 
-        If (DAC < &H10) Then
-            Buck4New = "0" & Hex(DAC)
+        If (Buck4Byte < &H10) Then
+            Buck4New = "0" & Hex(Buck4Byte)
         Else
-            Buck4New = Hex(DAC)
+            Buck4New = Hex(Buck4Byte)
         End If
 
 
@@ -626,36 +626,36 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub UpdateReg5()
 
-        Dim DAC As Integer
+        Dim Buck5Byte As Integer
 
         If CheckBoxEN5.Checked Then
-            DAC = &H80
+            Buck5Byte = &H80
         Else
-            DAC = &H0
+            Buck5Byte = &H0
         End If
 
         If CheckBoxMode5.Checked Then
-            DAC = DAC + &H40
+            Buck5Byte = Buck5Byte + &H40
         End If
 
         If RadioPhase5_90.Checked Then
-            DAC = DAC + &H10
+            Buck5Byte = Buck5Byte + &H10
         ElseIf RadioPhase5_180.Checked Then
-            DAC = DAC + &H20
+            Buck5Byte = Buck5Byte + &H20
         ElseIf RadioPhase5_270.Checked Then
-            DAC = DAC + &H30
+            Buck5Byte = Buck5Byte + &H30
         End If
 
         Dim Temp5 As Integer
 
         Temp5 = Abs(Buck5DACSlider.Value)
 
-        DAC = DAC + Temp5
+        Buck5Byte = Buck5Byte + Temp5
 
-        If (DAC < &H10) Then
-            Buck5New = "0" & Hex(DAC)
+        If (Buck5Byte < &H10) Then
+            Buck5New = "0" & Hex(Buck5Byte)
         Else
-            Buck5New = Hex(DAC)
+            Buck5New = Hex(Buck5Byte)
         End If
 
 
@@ -670,36 +670,36 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub UpdateReg6()
 
-        Dim DAC As Integer
+        Dim Buck6Byte As Integer
 
         If CheckBoxEN6.Checked Then
-            DAC = &H80
+            Buck6Byte = &H80
         Else
-            DAC = &H0
+            Buck6Byte = &H0
         End If
 
         If CheckBoxMode6.Checked Then
-            DAC = DAC + &H40
+            Buck6Byte = Buck6Byte + &H40
         End If
 
         If RadioPhase6_90.Checked Then
-            DAC = DAC + &H10
+            Buck6Byte = Buck6Byte + &H10
         ElseIf RadioPhase6_180.Checked Then
-            DAC = DAC + &H20
+            Buck6Byte = Buck6Byte + &H20
         ElseIf RadioPhase6_270.Checked Then
-            DAC = DAC + &H30
+            Buck6Byte = Buck6Byte + &H30
         End If
 
         Dim Temp6 As Integer
 
         Temp6 = Abs(Buck6DACSlider.Value)
 
-        DAC = DAC + Temp6
+        Buck6Byte = Buck6Byte + Temp6
 
-        If (DAC < &H10) Then
-            Buck6New = "0" & Hex(DAC)
+        If (Buck6Byte < &H10) Then
+            Buck6New = "0" & Hex(Buck6Byte)
         Else
-            Buck6New = Hex(DAC)
+            Buck6New = Hex(Buck6Byte)
         End If
 
 
@@ -714,36 +714,36 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub UpdateReg7()
 
-        Dim DAC As Integer
+        Dim Buck7Byte As Integer
 
         If CheckBoxEN7.Checked Then
-            DAC = &H80
+            Buck7Byte = &H80
         Else
-            DAC = &H0
+            Buck7Byte = &H0
         End If
 
         If CheckBoxMode7.Checked Then
-            DAC = DAC + &H40
+            Buck7Byte = Buck7Byte + &H40
         End If
 
         If RadioPhase7_90.Checked Then
-            DAC = DAC + &H10
+            Buck7Byte = Buck7Byte + &H10
         ElseIf RadioPhase7_180.Checked Then
-            DAC = DAC + &H20
+            Buck7Byte = Buck7Byte + &H20
         ElseIf RadioPhase7_270.Checked Then
-            DAC = DAC + &H30
+            Buck7Byte = Buck7Byte + &H30
         End If
 
         Dim Temp7 As Integer
 
         Temp7 = Abs(Buck7DACSlider.Value)
 
-        DAC = DAC + Temp7
+        Buck7Byte = Buck7Byte + Temp7
 
-        If (DAC < &H10) Then
-            Buck7New = "0" & Hex(DAC)
+        If (Buck7Byte < &H10) Then
+            Buck7New = "0" & Hex(Buck7Byte)
         Else
-            Buck7New = Hex(DAC)
+            Buck7New = Hex(Buck7Byte)
         End If
 
 
@@ -758,36 +758,36 @@ Partial Public Class D3375
     ''' </summary>
     Private Sub UpdateReg8()
 
-        Dim DAC As Integer
+        Dim Buck8Byte As Integer
 
         If CheckBoxEN8.Checked Then
-            DAC = &H80
+            Buck8Byte = &H80
         Else
-            DAC = &H0
+            Buck8Byte = &H0
         End If
 
         If CheckBoxMode8.Checked Then
-            DAC = DAC + &H40
+            Buck8Byte = Buck8Byte + &H40
         End If
 
         If RadioPhase8_90.Checked Then
-            DAC = DAC + &H10
+            Buck8Byte = Buck8Byte + &H10
         ElseIf RadioPhase8_180.Checked Then
-            DAC = DAC + &H20
+            Buck8Byte = Buck8Byte + &H20
         ElseIf RadioPhase8_270.Checked Then
-            DAC = DAC + &H30
+            Buck8Byte = Buck8Byte + &H30
         End If
 
         Dim Temp8 As Integer
 
         Temp8 = Abs(Buck8DACSlider.Value)
 
-        DAC = DAC + Temp8
+        Buck8Byte = Buck8Byte + Temp8
 
-        If (DAC < &H10) Then
-            Buck8New = "0" & Hex(DAC)
+        If (Buck8Byte < &H10) Then
+            Buck8New = "0" & Hex(Buck8Byte)
         Else
-            Buck8New = Hex(DAC)
+            Buck8New = Hex(Buck8Byte)
         End If
 
 
