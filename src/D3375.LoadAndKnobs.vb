@@ -89,10 +89,8 @@ Partial Public Class D3375
     End Sub
 
     Private Sub Buck1DACSlider_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Buck1DACSlider.Scroll
-        Dim bat As Single
         Dim vout As Single
-        bat = Math.Abs(Buck1DACSlider.Value)
-        Buck1RefBox.Text = (bat * 25.0F) + 425.0F
+        Buck1RefBox.Text = (Math.Abs(Buck1DACSlider.Value) * 25.0F) + 425.0F
         vout = ResistorValuesform.Vout1Mult * Val(Buck1RefBox.Text)
         Buck1VOUTBox.Text = Math.Round(vout / 1000, 3)
         UpdateReg1()
@@ -101,10 +99,8 @@ Partial Public Class D3375
     End Sub
 
     Private Sub Buck2DACSlider_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Buck2DACSlider.Scroll
-        Dim bat As Single
         Dim vout As Single
-        bat = Math.Abs(Buck2DACSlider.Value)
-        Buck2RefBox.Text = (bat * 25.0F) + 425.0F
+        Buck2RefBox.Text = (Math.Abs(Buck2DACSlider.Value) * 25.0F) + 425.0F
         vout = ResistorValuesform.Vout2Mult * Val(Buck2RefBox.Text)
         Buck2VOUTBox.Text = Math.Round(vout / 1000, 3)
         UpdateReg2()
@@ -113,10 +109,8 @@ Partial Public Class D3375
     End Sub
 
     Private Sub Buck3DACSlider_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Buck3DACSlider.Scroll
-        Dim bat As Single
         Dim vout As Single
-        bat = Math.Abs(Buck3DACSlider.Value)
-        Buck3RefBox.Text = (bat * 25.0F) + 425.0F
+        Buck3RefBox.Text = (Math.Abs(Buck3DACSlider.Value) * 25.0F) + 425.0F
         vout = ResistorValuesform.Vout3Mult * Val(Buck3RefBox.Text)
         Buck3VOUTBox.Text = Math.Round(vout / 1000, 3)
         UpdateReg3()
@@ -125,10 +119,8 @@ Partial Public Class D3375
     End Sub
 
     Private Sub Buck4DACSlider_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Buck4DACSlider.Scroll
-        Dim bat As Single
         Dim vout As Single
-        bat = Math.Abs(Buck4DACSlider.Value)
-        Buck4RefBox.Text = (bat * 25.0F) + 425.0F
+        Buck4RefBox.Text = (Math.Abs(Buck4DACSlider.Value) * 25.0F) + 425.0F
         vout = ResistorValuesform.Vout4Mult * Val(Buck4RefBox.Text)
         Buck4VOUTBox.Text = Math.Round(vout / 1000, 3)
         UpdateReg4()
@@ -137,10 +129,8 @@ Partial Public Class D3375
     End Sub
 
     Private Sub Buck5DACSlider_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Buck5DACSlider.Scroll
-        Dim bat As Single
         Dim vout As Single
-        bat = Math.Abs(Buck5DACSlider.Value)
-        Buck5RefBox.Text = (bat * 25.0F) + 425.0F
+        Buck5RefBox.Text = (Math.Abs(Buck5DACSlider.Value) * 25.0F) + 425.0F
         vout = ResistorValuesform.Vout5Mult * Val(Buck5RefBox.Text)
         Buck5VOUTBox.Text = Math.Round(vout / 1000, 3)
         UpdateReg5()
@@ -149,10 +139,8 @@ Partial Public Class D3375
     End Sub
 
     Private Sub Buck6DACSlider_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Buck6DACSlider.Scroll
-        Dim bat As Single
         Dim vout As Single
-        bat = Math.Abs(Buck6DACSlider.Value)
-        Buck6RefBox.Text = (bat * 25.0F) + 425.0F
+        Buck6RefBox.Text = (Math.Abs(Buck6DACSlider.Value) * 25.0F) + 425.0F
         vout = ResistorValuesform.Vout6Mult * Val(Buck6RefBox.Text)
         Buck6VOUTBox.Text = Math.Round(vout / 1000, 3)
         UpdateReg6()

@@ -6,16 +6,14 @@ Partial Public Class D3375
     ''' register 7.
     ''' </summary>
     Private Sub Buck7DACSlider_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Buck7DACSlider.Scroll
-        Dim bat As Single
         Dim vout As Single
         ' Math.Abs makes a negative slider value give the same reference as the matching positive
         ' one.
-        bat = Math.Abs(Buck7DACSlider.Value)
         ' The reference is 425 plus 25 per slider step. For example, step 10 gives 10 * 25 + 425 =
         ' 675, and step 0 gives 425.
-        Buck7RefBox.Text = (bat * 25.0F) + 425.0F
-        ' The output is worked out from the text now in the box, not from bat, so it matches what
-        ' the user sees. With Vout7Mult = 2 and a reference of 675, vout is 1350.
+        Buck7RefBox.Text = (Math.Abs(Buck7DACSlider.Value) * 25.0F) + 425.0F
+        ' The output is worked out from the text now in the box, not from the slider, so it
+        ' matches what the user sees. With Vout7Mult = 2 and a reference of 675, vout is 1350.
         vout = ResistorValuesform.Vout7Mult * Val(Buck7RefBox.Text)
         ' Dividing by 1000 and rounding to three places turns 1350 into 1.35 for display.
         Buck7VOUTBox.Text = Math.Round(vout / 1000, 3)
@@ -81,11 +79,9 @@ Partial Public Class D3375
     ''' Works like Buck7DACSlider_Scroll, but for channel 8, using Vout8Mult and register 8.
     ''' </summary>
     Private Sub Buck8DACSlider_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Buck8DACSlider.Scroll
-        Dim bat As Single
         Dim vout As Single
-        bat = Math.Abs(Buck8DACSlider.Value)
         ' Step 4 gives 4 * 25 + 425 = 525.
-        Buck8RefBox.Text = (bat * 25.0F) + 425.0F
+        Buck8RefBox.Text = (Math.Abs(Buck8DACSlider.Value) * 25.0F) + 425.0F
         vout = ResistorValuesform.Vout8Mult * Val(Buck8RefBox.Text)
         Buck8VOUTBox.Text = Math.Round(vout / 1000, 3)
         UpdateReg8()

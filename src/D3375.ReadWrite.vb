@@ -549,7 +549,6 @@ Partial Public Class D3375
 
         ' Buck register layout: bit 7 is enable, bit 6 is mode, bits 5-4 are phase (00 is 0, 01 is
         ' 90, 10 is 180, 11 is 270) and bits 3-0 are the DAC code 0 to 15.
-        Dim Buck1VdacFloat As Single
         Dim Buck1VoutFloat As Single
 
 
@@ -564,12 +563,11 @@ Partial Public Class D3375
         If ((Buck1Byte And &H30) = &H0) Then RadioPhase1_0.Checked = True
         ' The slider holds the code negated, so it must accept -15 to 0. Abs on the next line
         ' recovers the code.
-        Buck1DACSlider.Value = -Val(Buck1Byte And &HF) 'little endian encoding to big endian decoding
-        Buck1VdacFloat = Abs(Buck1DACSlider.Value)
+        Buck1DACSlider.Value = -(Buck1Byte And &HF)
         ' Reference = code × 25 + 425, which gives 425 at code 0 up to 800 at code 15; for
         ' example, code 6 gives 575. The result is always a whole number, so the round trip
         ' through CStr and Val loses nothing.
-        Buck1RefBox.Text = CStr(Buck1VdacFloat * 25 + 425)
+        Buck1RefBox.Text = CStr(Abs(Buck1DACSlider.Value) * 25 + 425)
         Buck1VoutFloat = CSng(ResistorValuesform.Vout1Mult * Val(Buck1RefBox.Text))
         ' Output = multiplier × reference, shown divided by 1000 and rounded to three decimals.
         ' For example, a multiplier of 2 with code 6 gives 1150, shown as 1.15.
@@ -581,7 +579,6 @@ Partial Public Class D3375
     Private Sub Update2Knobs()
 
         ' Same bit layout and arithmetic as Update1Knobs, using Vout2Mult.
-        Dim Buck2VdacFloat As Single
         Dim Buck2VoutFloat As Single
 
         Dim Buck2Byte As Byte
@@ -592,9 +589,8 @@ Partial Public Class D3375
         If ((Buck2Byte And &H30) = &H20) Then RadioPhase2_180.Checked = True
         If ((Buck2Byte And &H30) = &H10) Then RadioPhase2_90.Checked = True
         If ((Buck2Byte And &H30) = &H0) Then RadioPhase2_0.Checked = True
-        Buck2DACSlider.Value = -Val(Buck2Byte And &HF) 'little endian encoding to big endian decoding
-        Buck2VdacFloat = Abs(Buck2DACSlider.Value)
-        Buck2RefBox.Text = CStr(Buck2VdacFloat * 25 + 425)
+        Buck2DACSlider.Value = -(Buck2Byte And &HF)
+        Buck2RefBox.Text = CStr(Abs(Buck2DACSlider.Value) * 25 + 425)
         Buck2VoutFloat = CSng(ResistorValuesform.Vout2Mult * Val(Buck2RefBox.Text))
         Buck2VOUTBox.Text = Round(Buck2VoutFloat / 1000, 3)
         Buck2Colors()
@@ -604,7 +600,6 @@ Partial Public Class D3375
     Private Sub Update3Knobs()
 
         ' Same bit layout and arithmetic as Update1Knobs, using Vout3Mult.
-        Dim Buck3VdacFloat As Single
         Dim Buck3VoutFloat As Single
 
         Dim Buck3Byte As Byte
@@ -615,9 +610,8 @@ Partial Public Class D3375
         If ((Buck3Byte And &H30) = &H20) Then RadioPhase3_180.Checked = True
         If ((Buck3Byte And &H30) = &H10) Then RadioPhase3_90.Checked = True
         If ((Buck3Byte And &H30) = &H0) Then RadioPhase3_0.Checked = True
-        Buck3DACSlider.Value = -Val(Buck3Byte And &HF) 'little endian encoding to big endian decoding
-        Buck3VdacFloat = Abs(Buck3DACSlider.Value)
-        Buck3RefBox.Text = CStr(Buck3VdacFloat * 25 + 425)
+        Buck3DACSlider.Value = -(Buck3Byte And &HF)
+        Buck3RefBox.Text = CStr(Abs(Buck3DACSlider.Value) * 25 + 425)
         Buck3VoutFloat = CSng(ResistorValuesform.Vout3Mult * Val(Buck3RefBox.Text))
         Buck3VOUTBox.Text = Round(Buck3VoutFloat / 1000, 3)
         Buck3Colors()
@@ -627,7 +621,6 @@ Partial Public Class D3375
     Private Sub Update4Knobs()
 
         ' Same bit layout and arithmetic as Update1Knobs, using Vout4Mult.
-        Dim Buck4VdacFloat As Single
         Dim Buck4VoutFloat As Single
 
         Dim Buck4Byte As Byte
@@ -638,9 +631,8 @@ Partial Public Class D3375
         If ((Buck4Byte And &H30) = &H20) Then RadioPhase4_180.Checked = True
         If ((Buck4Byte And &H30) = &H10) Then RadioPhase4_90.Checked = True
         If ((Buck4Byte And &H30) = &H0) Then RadioPhase4_0.Checked = True
-        Buck4DACSlider.Value = -Val(Buck4Byte And &HF) 'little endian encoding to big endian decoding
-        Buck4VdacFloat = Abs(Buck4DACSlider.Value)
-        Buck4RefBox.Text = CStr(Buck4VdacFloat * 25 + 425)
+        Buck4DACSlider.Value = -(Buck4Byte And &HF)
+        Buck4RefBox.Text = CStr(Abs(Buck4DACSlider.Value) * 25 + 425)
         Buck4VoutFloat = CSng(ResistorValuesform.Vout4Mult * Val(Buck4RefBox.Text))
         Buck4VOUTBox.Text = Round(Buck4VoutFloat / 1000, 3)
         Buck4Colors()

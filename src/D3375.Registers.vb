@@ -43,14 +43,11 @@ Partial Public Class D3375
 
         ' The slider holds the code negated, so its range must span -15 through 0. Every later
         ' read of the slider takes Abs to undo the sign.
-        Buck5DACSlider.Value = -Val(Buck5Byte And &HF)
+        Buck5DACSlider.Value = -(Buck5Byte And &HF)
 
-        Dim Temp5 As Single
-
-        Temp5 = Abs(Buck5DACSlider.Value)
         ' The reference is 425 plus 25 per code step. Code 0 gives 425, code 3 gives 500 and code
         ' 15 gives 800.
-        Buck5RefBox.Text = (Temp5 * 25) + 425
+        Buck5RefBox.Text = (Abs(Buck5DACSlider.Value) * 25) + 425
         Dim Vout5 As Single
         ' The shown output is the reference times the ResistorValuesform multiplier, divided by
         ' 1000 and rounded to three places. A multiplier of 2 on a reference of 500 shows 1.
@@ -93,12 +90,9 @@ Partial Public Class D3375
             RadioPhase6_0.Checked = True
         End If
 
-        Buck6DACSlider.Value = -Val(Buck6Byte And &HF)
+        Buck6DACSlider.Value = -(Buck6Byte And &HF)
 
-        Dim Temp6 As Single
-
-        Temp6 = Abs(Buck6DACSlider.Value)
-        Buck6RefBox.Text = (Temp6 * 25) + 425
+        Buck6RefBox.Text = (Abs(Buck6DACSlider.Value) * 25) + 425
         Dim Vout6 As Single
         Vout6 = (ResistorValuesform.Vout6Mult * Val(Buck6RefBox.Text))
         Buck6VOUTBox.Text = Round(Vout6 / 1000, 3)
@@ -138,12 +132,9 @@ Partial Public Class D3375
             RadioPhase7_0.Checked = True
         End If
 
-        Buck7DACSlider.Value = -Val(Buck7Byte And &HF)
+        Buck7DACSlider.Value = -(Buck7Byte And &HF)
 
-        Dim Temp7 As Single
-
-        Temp7 = Abs(Buck7DACSlider.Value)
-        Buck7RefBox.Text = (Temp7 * 25) + 425
+        Buck7RefBox.Text = (Abs(Buck7DACSlider.Value) * 25) + 425
         Dim Vout7 As Single
         Vout7 = (ResistorValuesform.Vout7Mult * Val(Buck7RefBox.Text))
         Buck7VOUTBox.Text = Round(Vout7 / 1000, 3)
@@ -183,12 +174,9 @@ Partial Public Class D3375
             RadioPhase8_0.Checked = True
         End If
 
-        Buck8DACSlider.Value = -Val(Buck8Byte And &HF)
+        Buck8DACSlider.Value = -(Buck8Byte And &HF)
 
-        Dim Temp8 As Single
-
-        Temp8 = Abs(Buck8DACSlider.Value)
-        Buck8RefBox.Text = (Temp8 * 25) + 425
+        Buck8RefBox.Text = (Abs(Buck8DACSlider.Value) * 25) + 425
         Dim Vout8 As Single
         Vout8 = (ResistorValuesform.Vout8Mult * Val(Buck8RefBox.Text))
         Buck8VOUTBox.Text = Round(Vout8 / 1000, 3)
@@ -468,13 +456,9 @@ Partial Public Class D3375
             Buck1Byte = Buck1Byte + &H30
         End If
 
-        Dim Temp1 As Integer
-
-        Temp1 = Abs(Buck1DACSlider.Value)
-
         ' The code must stay within 0-15. A larger slider magnitude would carry into the phase and
         ' mode bits and could push the byte past FF, giving three hex digits.
-        Buck1Byte = Buck1Byte + Temp1
+        Buck1Byte = Buck1Byte + Abs(Buck1DACSlider.Value)
 
         If (Buck1Byte < &H10) Then
             Buck1New = "0" & Hex(Buck1Byte)
@@ -514,11 +498,7 @@ Partial Public Class D3375
             Buck2Byte = Buck2Byte + &H30
         End If
 
-        Dim Temp2 As Integer
-
-        Temp2 = Abs(Buck2DACSlider.Value)
-
-        Buck2Byte = Buck2Byte + Temp2
+        Buck2Byte = Buck2Byte + Abs(Buck2DACSlider.Value)
 
         If (Buck2Byte < &H10) Then
             Buck2New = "0" & Hex(Buck2Byte)
@@ -558,11 +538,7 @@ Partial Public Class D3375
             Buck3Byte = Buck3Byte + &H30
         End If
 
-        Dim Temp3 As Integer
-
-        Temp3 = Abs(Buck3DACSlider.Value)
-
-        Buck3Byte = Buck3Byte + Temp3
+        Buck3Byte = Buck3Byte + Abs(Buck3DACSlider.Value)
 
         If (Buck3Byte < &H10) Then
             Buck3New = "0" & Hex(Buck3Byte)
@@ -602,11 +578,7 @@ Partial Public Class D3375
             Buck4Byte = Buck4Byte + &H30
         End If
 
-        Dim Temp4 As Integer
-
-        Temp4 = Abs(Buck4DACSlider.Value)
-
-        Buck4Byte = Buck4Byte + Temp4
+        Buck4Byte = Buck4Byte + Abs(Buck4DACSlider.Value)
 
         If (Buck4Byte < &H10) Then
             Buck4New = "0" & Hex(Buck4Byte)
@@ -646,11 +618,7 @@ Partial Public Class D3375
             Buck5Byte = Buck5Byte + &H30
         End If
 
-        Dim Temp5 As Integer
-
-        Temp5 = Abs(Buck5DACSlider.Value)
-
-        Buck5Byte = Buck5Byte + Temp5
+        Buck5Byte = Buck5Byte + Abs(Buck5DACSlider.Value)
 
         If (Buck5Byte < &H10) Then
             Buck5New = "0" & Hex(Buck5Byte)
@@ -690,11 +658,7 @@ Partial Public Class D3375
             Buck6Byte = Buck6Byte + &H30
         End If
 
-        Dim Temp6 As Integer
-
-        Temp6 = Abs(Buck6DACSlider.Value)
-
-        Buck6Byte = Buck6Byte + Temp6
+        Buck6Byte = Buck6Byte + Abs(Buck6DACSlider.Value)
 
         If (Buck6Byte < &H10) Then
             Buck6New = "0" & Hex(Buck6Byte)
@@ -734,11 +698,7 @@ Partial Public Class D3375
             Buck7Byte = Buck7Byte + &H30
         End If
 
-        Dim Temp7 As Integer
-
-        Temp7 = Abs(Buck7DACSlider.Value)
-
-        Buck7Byte = Buck7Byte + Temp7
+        Buck7Byte = Buck7Byte + Abs(Buck7DACSlider.Value)
 
         If (Buck7Byte < &H10) Then
             Buck7New = "0" & Hex(Buck7Byte)
@@ -778,11 +738,7 @@ Partial Public Class D3375
             Buck8Byte = Buck8Byte + &H30
         End If
 
-        Dim Temp8 As Integer
-
-        Temp8 = Abs(Buck8DACSlider.Value)
-
-        Buck8Byte = Buck8Byte + Temp8
+        Buck8Byte = Buck8Byte + Abs(Buck8DACSlider.Value)
 
         If (Buck8Byte < &H10) Then
             Buck8New = "0" & Hex(Buck8Byte)
