@@ -528,17 +528,17 @@ Partial Public Class D3375
         GlobalByte = Val("&H" & GlobalWriteBox.Text)
         ' Global register bits: 7 is Reset All, 4 is Ignore EN, 6-5 are temperature, 3 is 1k PD, 2
         ' is Slow Edge and 1 is Read Temp. Bit 0 is not decoded here.
-        If ((GlobalByte And &H80) = &H80) Then CheckBoxResetAll.Checked = True Else CheckBoxResetAll.Checked = 0
-        If ((GlobalByte And &H10) = &H10) Then CheckIgnoreEN.Checked = True Else CheckIgnoreEN.Checked = 0
+        If ((GlobalByte And ResetAllMask) = ResetAllMask) Then CheckBoxResetAll.Checked = True Else CheckBoxResetAll.Checked = False
+        If ((GlobalByte And IgnoreENMask) = IgnoreENMask) Then CheckIgnoreEN.Checked = True Else CheckIgnoreEN.Checked = False
         ' Bits 6-5 map 00 to 15, 01 to 40, 10 to 55 and 11 to 65. Exactly one of the four tests
         ' matches, so one temperature radio button is always set.
-        If ((GlobalByte And &H60) = &H60) Then RadioTemp65.Checked = True
-        If ((GlobalByte And &H60) = &H40) Then RadioTemp55.Checked = True
-        If ((GlobalByte And &H60) = &H20) Then RadioTemp40.Checked = True
-        If ((GlobalByte And &H60) = &H0) Then RadioTemp15.Checked = True
-        If ((GlobalByte And &H8) = &H8) Then Check1kPD.Checked = True Else Check1kPD.Checked = 0
-        If ((GlobalByte And &H4) = &H4) Then CheckSlowEdge.Checked = True Else CheckSlowEdge.Checked = 0
-        If ((GlobalByte And &H2) = &H2) Then CheckReadTemp.Checked = True Else CheckReadTemp.Checked = 0
+        If ((GlobalByte And TMax_65Mask) = TMax_65Mask) Then RadioTemp65.Checked = True
+        If ((GlobalByte And TMax_65Mask) = TMax_55Mask) Then RadioTemp55.Checked = True
+        If ((GlobalByte And TMax_65Mask) = TMax_40Mask) Then RadioTemp40.Checked = True
+        If ((GlobalByte And TMax_65Mask) = &H0) Then RadioTemp15.Checked = True
+        If ((GlobalByte And SW1KPullDownMask) = SW1KPullDownMask) Then Check1kPD.Checked = True Else Check1kPD.Checked = False
+        If ((GlobalByte And SlowEdgeMask) = SlowEdgeMask) Then CheckSlowEdge.Checked = True Else CheckSlowEdge.Checked = False
+        If ((GlobalByte And ReadTempMask) = ReadTempMask) Then CheckReadTemp.Checked = True Else CheckReadTemp.Checked = False
 
 
         GlobalColors()
@@ -555,15 +555,15 @@ Partial Public Class D3375
         Dim Buck1Byte As Byte
         ' As in Update0Knobs, box text above FF overflows this Byte.
         Buck1Byte = Val("&H" & Buck1WriteBox.Text)
-        If ((Buck1Byte And &H80) = &H80) Then CheckBoxEN1.Checked = True Else CheckBoxEN1.Checked = 0
-        If ((Buck1Byte And &H40) = &H40) Then CheckBoxMode1.Checked = True Else CheckBoxMode1.Checked = 0
-        If ((Buck1Byte And &H30) = &H30) Then RadioPhase1_270.Checked = True
-        If ((Buck1Byte And &H30) = &H20) Then RadioPhase1_180.Checked = True
-        If ((Buck1Byte And &H30) = &H10) Then RadioPhase1_90.Checked = True
-        If ((Buck1Byte And &H30) = &H0) Then RadioPhase1_0.Checked = True
+        If ((Buck1Byte And BuckENMask) = BuckENMask) Then CheckBoxEN1.Checked = True Else CheckBoxEN1.Checked = False
+        If ((Buck1Byte And BuckModeMask) = BuckModeMask) Then CheckBoxMode1.Checked = True Else CheckBoxMode1.Checked = False
+        If ((Buck1Byte And BuckPhase270Mask) = BuckPhase270Mask) Then RadioPhase1_270.Checked = True
+        If ((Buck1Byte And BuckPhase270Mask) = BuckPhase180Mask) Then RadioPhase1_180.Checked = True
+        If ((Buck1Byte And BuckPhase270Mask) = BuckPhase90Mask) Then RadioPhase1_90.Checked = True
+        If ((Buck1Byte And BuckPhase270Mask) = &H0) Then RadioPhase1_0.Checked = True
         ' The slider holds the code negated, so it must accept -15 to 0. Abs on the next line
         ' recovers the code.
-        Buck1DACSlider.Value = -(Buck1Byte And &HF)
+        Buck1DACSlider.Value = -(Buck1Byte And BuckDACMask)
         ' Reference = code × 25 + 425, which gives 425 at code 0 up to 800 at code 15; for
         ' example, code 6 gives 575. The result is always a whole number, so the round trip
         ' through CStr and Val loses nothing.
@@ -583,13 +583,13 @@ Partial Public Class D3375
 
         Dim Buck2Byte As Byte
         Buck2Byte = Val("&H" & Buck2WriteBox.Text)
-        If ((Buck2Byte And &H80) = &H80) Then CheckBoxEN2.Checked = True Else CheckBoxEN2.Checked = 0
-        If ((Buck2Byte And &H40) = &H40) Then CheckBoxMode2.Checked = True Else CheckBoxMode2.Checked = 0
-        If ((Buck2Byte And &H30) = &H30) Then RadioPhase2_270.Checked = True
-        If ((Buck2Byte And &H30) = &H20) Then RadioPhase2_180.Checked = True
-        If ((Buck2Byte And &H30) = &H10) Then RadioPhase2_90.Checked = True
-        If ((Buck2Byte And &H30) = &H0) Then RadioPhase2_0.Checked = True
-        Buck2DACSlider.Value = -(Buck2Byte And &HF)
+        If ((Buck2Byte And BuckENMask) = BuckENMask) Then CheckBoxEN2.Checked = True Else CheckBoxEN2.Checked = False
+        If ((Buck2Byte And BuckModeMask) = BuckModeMask) Then CheckBoxMode2.Checked = True Else CheckBoxMode2.Checked = False
+        If ((Buck2Byte And BuckPhase270Mask) = BuckPhase270Mask) Then RadioPhase2_270.Checked = True
+        If ((Buck2Byte And BuckPhase270Mask) = BuckPhase180Mask) Then RadioPhase2_180.Checked = True
+        If ((Buck2Byte And BuckPhase270Mask) = BuckPhase90Mask) Then RadioPhase2_90.Checked = True
+        If ((Buck2Byte And BuckPhase270Mask) = &H0) Then RadioPhase2_0.Checked = True
+        Buck2DACSlider.Value = -(Buck2Byte And BuckDACMask)
         Buck2RefBox.Text = CStr(Abs(Buck2DACSlider.Value) * 25 + 425)
         Buck2VoutFloat = CSng(ResistorValuesform.Vout2Mult * Val(Buck2RefBox.Text))
         Buck2VOUTBox.Text = Round(Buck2VoutFloat / 1000, 3)
@@ -604,13 +604,13 @@ Partial Public Class D3375
 
         Dim Buck3Byte As Byte
         Buck3Byte = Val("&H" & Buck3WriteBox.Text)
-        If ((Buck3Byte And &H80) = &H80) Then CheckBoxEN3.Checked = True Else CheckBoxEN3.Checked = 0
-        If ((Buck3Byte And &H40) = &H40) Then CheckBoxMode3.Checked = True Else CheckBoxMode3.Checked = 0
-        If ((Buck3Byte And &H30) = &H30) Then RadioPhase3_270.Checked = True
-        If ((Buck3Byte And &H30) = &H20) Then RadioPhase3_180.Checked = True
-        If ((Buck3Byte And &H30) = &H10) Then RadioPhase3_90.Checked = True
-        If ((Buck3Byte And &H30) = &H0) Then RadioPhase3_0.Checked = True
-        Buck3DACSlider.Value = -(Buck3Byte And &HF)
+        If ((Buck3Byte And BuckENMask) = BuckENMask) Then CheckBoxEN3.Checked = True Else CheckBoxEN3.Checked = False
+        If ((Buck3Byte And BuckModeMask) = BuckModeMask) Then CheckBoxMode3.Checked = True Else CheckBoxMode3.Checked = False
+        If ((Buck3Byte And BuckPhase270Mask) = BuckPhase270Mask) Then RadioPhase3_270.Checked = True
+        If ((Buck3Byte And BuckPhase270Mask) = BuckPhase180Mask) Then RadioPhase3_180.Checked = True
+        If ((Buck3Byte And BuckPhase270Mask) = BuckPhase90Mask) Then RadioPhase3_90.Checked = True
+        If ((Buck3Byte And BuckPhase270Mask) = &H0) Then RadioPhase3_0.Checked = True
+        Buck3DACSlider.Value = -(Buck3Byte And BuckDACMask)
         Buck3RefBox.Text = CStr(Abs(Buck3DACSlider.Value) * 25 + 425)
         Buck3VoutFloat = CSng(ResistorValuesform.Vout3Mult * Val(Buck3RefBox.Text))
         Buck3VOUTBox.Text = Round(Buck3VoutFloat / 1000, 3)
@@ -625,13 +625,13 @@ Partial Public Class D3375
 
         Dim Buck4Byte As Byte
         Buck4Byte = Val("&H" & Buck4WriteBox.Text)
-        If ((Buck4Byte And &H80) = &H80) Then CheckBoxEN4.Checked = True Else CheckBoxEN4.Checked = 0
-        If ((Buck4Byte And &H40) = &H40) Then CheckBoxMode4.Checked = True Else CheckBoxMode4.Checked = 0
-        If ((Buck4Byte And &H30) = &H30) Then RadioPhase4_270.Checked = True
-        If ((Buck4Byte And &H30) = &H20) Then RadioPhase4_180.Checked = True
-        If ((Buck4Byte And &H30) = &H10) Then RadioPhase4_90.Checked = True
-        If ((Buck4Byte And &H30) = &H0) Then RadioPhase4_0.Checked = True
-        Buck4DACSlider.Value = -(Buck4Byte And &HF)
+        If ((Buck4Byte And BuckENMask) = BuckENMask) Then CheckBoxEN4.Checked = True Else CheckBoxEN4.Checked = False
+        If ((Buck4Byte And BuckModeMask) = BuckModeMask) Then CheckBoxMode4.Checked = True Else CheckBoxMode4.Checked = False
+        If ((Buck4Byte And BuckPhase270Mask) = BuckPhase270Mask) Then RadioPhase4_270.Checked = True
+        If ((Buck4Byte And BuckPhase270Mask) = BuckPhase180Mask) Then RadioPhase4_180.Checked = True
+        If ((Buck4Byte And BuckPhase270Mask) = BuckPhase90Mask) Then RadioPhase4_90.Checked = True
+        If ((Buck4Byte And BuckPhase270Mask) = &H0) Then RadioPhase4_0.Checked = True
+        Buck4DACSlider.Value = -(Buck4Byte And BuckDACMask)
         Buck4RefBox.Text = CStr(Abs(Buck4DACSlider.Value) * 25 + 425)
         Buck4VoutFloat = CSng(ResistorValuesform.Vout4Mult * Val(Buck4RefBox.Text))
         Buck4VOUTBox.Text = Round(Buck4VoutFloat / 1000, 3)

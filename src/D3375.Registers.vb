@@ -17,13 +17,13 @@ Partial Public Class D3375
         ' throws, so the box must hold at most two hex digits.
         Buck5Byte = Val("&H" & Buck5WriteBox.Text)
 
-        If ((Buck5Byte And &H80) = &H80) Then
+        If ((Buck5Byte And BuckENMask) = BuckENMask) Then
             CheckBoxEN5.Checked = True
         Else
             CheckBoxEN5.Checked = False
         End If
 
-        If ((Buck5Byte And &H40) = &H40) Then
+        If ((Buck5Byte And BuckModeMask) = BuckModeMask) Then
             CheckBoxMode5.Checked = True
         Else
             CheckBoxMode5.Checked = False
@@ -31,11 +31,11 @@ Partial Public Class D3375
 
         ' Phase bits 5-4 map 11 to 270, 10 to 180, 01 to 90 and 00 to 0. These match the amounts
         ' UpdateReg5 adds.
-        If ((Buck5Byte And &H30) = &H30) Then
+        If ((Buck5Byte And BuckPhase270Mask) = BuckPhase270Mask) Then
             RadioPhase5_270.Checked = True
-        ElseIf ((Buck5Byte And &H30) = &H20) Then
+        ElseIf ((Buck5Byte And BuckPhase270Mask) = BuckPhase180Mask) Then
             RadioPhase5_180.Checked = True
-        ElseIf ((Buck5Byte And &H30) = &H10) Then
+        ElseIf ((Buck5Byte And BuckPhase270Mask) = BuckPhase90Mask) Then
             RadioPhase5_90.Checked = True
         Else
             RadioPhase5_0.Checked = True
@@ -43,7 +43,7 @@ Partial Public Class D3375
 
         ' The slider holds the code negated, so its range must span -15 through 0. Every later
         ' read of the slider takes Abs to undo the sign.
-        Buck5DACSlider.Value = -(Buck5Byte And &HF)
+        Buck5DACSlider.Value = -(Buck5Byte And BuckDACMask)
 
         ' The reference is 425 plus 25 per code step. Code 0 gives 425, code 3 gives 500 and code
         ' 15 gives 800.
@@ -68,29 +68,29 @@ Partial Public Class D3375
 
         Buck6Byte = Val("&H" & Buck6WriteBox.Text)
 
-        If ((Buck6Byte And &H80) = &H80) Then
+        If ((Buck6Byte And BuckENMask) = BuckENMask) Then
             CheckBoxEN6.Checked = True
         Else
             CheckBoxEN6.Checked = False
         End If
 
-        If ((Buck6Byte And &H40) = &H40) Then
+        If ((Buck6Byte And BuckModeMask) = BuckModeMask) Then
             CheckBoxMode6.Checked = True
         Else
             CheckBoxMode6.Checked = False
         End If
 
-        If ((Buck6Byte And &H30) = &H30) Then
+        If ((Buck6Byte And BuckPhase270Mask) = BuckPhase270Mask) Then
             RadioPhase6_270.Checked = True
-        ElseIf ((Buck6Byte And &H30) = &H20) Then
+        ElseIf ((Buck6Byte And BuckPhase270Mask) = BuckPhase180Mask) Then
             RadioPhase6_180.Checked = True
-        ElseIf ((Buck6Byte And &H30) = &H10) Then
+        ElseIf ((Buck6Byte And BuckPhase270Mask) = BuckPhase90Mask) Then
             RadioPhase6_90.Checked = True
         Else
             RadioPhase6_0.Checked = True
         End If
 
-        Buck6DACSlider.Value = -(Buck6Byte And &HF)
+        Buck6DACSlider.Value = -(Buck6Byte And BuckDACMask)
 
         Buck6RefBox.Text = (Abs(Buck6DACSlider.Value) * 25) + 425
         Dim Vout6 As Single
@@ -110,29 +110,29 @@ Partial Public Class D3375
 
         Buck7Byte = Val("&H" & Buck7WriteBox.Text)
 
-        If ((Buck7Byte And &H80) = &H80) Then
+        If ((Buck7Byte And BuckENMask) = BuckENMask) Then
             CheckBoxEN7.Checked = True
         Else
             CheckBoxEN7.Checked = False
         End If
 
-        If ((Buck7Byte And &H40) = &H40) Then
+        If ((Buck7Byte And BuckModeMask) = BuckModeMask) Then
             CheckBoxMode7.Checked = True
         Else
             CheckBoxMode7.Checked = False
         End If
 
-        If ((Buck7Byte And &H30) = &H30) Then
+        If ((Buck7Byte And BuckPhase270Mask) = BuckPhase270Mask) Then
             RadioPhase7_270.Checked = True
-        ElseIf ((Buck7Byte And &H30) = &H20) Then
+        ElseIf ((Buck7Byte And BuckPhase270Mask) = BuckPhase180Mask) Then
             RadioPhase7_180.Checked = True
-        ElseIf ((Buck7Byte And &H30) = &H10) Then
+        ElseIf ((Buck7Byte And BuckPhase270Mask) = BuckPhase90Mask) Then
             RadioPhase7_90.Checked = True
         Else
             RadioPhase7_0.Checked = True
         End If
 
-        Buck7DACSlider.Value = -(Buck7Byte And &HF)
+        Buck7DACSlider.Value = -(Buck7Byte And BuckDACMask)
 
         Buck7RefBox.Text = (Abs(Buck7DACSlider.Value) * 25) + 425
         Dim Vout7 As Single
@@ -152,29 +152,29 @@ Partial Public Class D3375
 
         Buck8Byte = Val("&H" & Buck8WriteBox.Text)
 
-        If ((Buck8Byte And &H80) = &H80) Then
+        If ((Buck8Byte And BuckENMask) = BuckENMask) Then
             CheckBoxEN8.Checked = True
         Else
             CheckBoxEN8.Checked = False
         End If
 
-        If ((Buck8Byte And &H40) = &H40) Then
+        If ((Buck8Byte And BuckModeMask) = BuckModeMask) Then
             CheckBoxMode8.Checked = True
         Else
             CheckBoxMode8.Checked = False
         End If
 
-        If ((Buck8Byte And &H30) = &H30) Then
+        If ((Buck8Byte And BuckPhase270Mask) = BuckPhase270Mask) Then
             RadioPhase8_270.Checked = True
-        ElseIf ((Buck8Byte And &H30) = &H20) Then
+        ElseIf ((Buck8Byte And BuckPhase270Mask) = BuckPhase180Mask) Then
             RadioPhase8_180.Checked = True
-        ElseIf ((Buck8Byte And &H30) = &H10) Then
+        ElseIf ((Buck8Byte And BuckPhase270Mask) = BuckPhase90Mask) Then
             RadioPhase8_90.Checked = True
         Else
             RadioPhase8_0.Checked = True
         End If
 
-        Buck8DACSlider.Value = -(Buck8Byte And &HF)
+        Buck8DACSlider.Value = -(Buck8Byte And BuckDACMask)
 
         Buck8RefBox.Text = (Abs(Buck8DACSlider.Value) * 25) + 425
         Dim Vout8 As Single
@@ -381,7 +381,7 @@ Partial Public Class D3375
         Dim GlobalByte As Integer
 
         If CheckBoxResetAll.Checked Then
-            GlobalByte = &H80
+            GlobalByte = ResetAllMask
         Else
             GlobalByte = &H0
         End If
@@ -389,29 +389,29 @@ Partial Public Class D3375
         ' The fields never overlap, so adding them equals OR-ing them. For example, reset all, 55
         ' and slow edge give &H80 + &H40 + &H4 = C4.
         If CheckIgnoreEN.Checked Then
-            GlobalByte = GlobalByte + &H10
+            GlobalByte = GlobalByte + IgnoreENMask
         End If
 
         ' When none of 40, 55 or 65 is selected, the temperature bits stay 00.
         If RadioTemp40.Checked Then
-            GlobalByte = GlobalByte + &H20
+            GlobalByte = GlobalByte + TMax_40Mask
         ElseIf RadioTemp55.Checked Then
-            GlobalByte = GlobalByte + &H40
+            GlobalByte = GlobalByte + TMax_55Mask
         ElseIf RadioTemp65.Checked Then
-            GlobalByte = GlobalByte + &H60
+            GlobalByte = GlobalByte + TMax_65Mask
         End If
 
 
         If Check1kPD.Checked Then
-            GlobalByte = GlobalByte + &H8
+            GlobalByte = GlobalByte + SW1KPullDownMask
         End If
 
         If CheckSlowEdge.Checked Then
-            GlobalByte = GlobalByte + &H4
+            GlobalByte = GlobalByte + SlowEdgeMask
         End If
 
         If CheckReadTemp.Checked Then
-            GlobalByte = GlobalByte + &H2
+            GlobalByte = GlobalByte + ReadTempMask
         End If
 
         ' Hex adds no leading zero, so values below &H10 are padded to keep two digits. For
@@ -438,22 +438,22 @@ Partial Public Class D3375
         Dim Buck1Byte As Integer
 
         If CheckBoxEN1.Checked Then
-            Buck1Byte = &H80
+            Buck1Byte = BuckENMask
         Else
             Buck1Byte = &H0
         End If
 
         If CheckBoxMode1.Checked Then
-            Buck1Byte = Buck1Byte + &H40
+            Buck1Byte = Buck1Byte + BuckModeMask
         End If
 
         ' When the 0 option is selected, or no option is, the phase bits stay 00.
         If RadioPhase1_90.Checked Then
-            Buck1Byte = Buck1Byte + &H10
+            Buck1Byte = Buck1Byte + BuckPhase90Mask
         ElseIf RadioPhase1_180.Checked Then
-            Buck1Byte = Buck1Byte + &H20
+            Buck1Byte = Buck1Byte + BuckPhase180Mask
         ElseIf RadioPhase1_270.Checked Then
-            Buck1Byte = Buck1Byte + &H30
+            Buck1Byte = Buck1Byte + BuckPhase270Mask
         End If
 
         ' The code must stay within 0-15. A larger slider magnitude would carry into the phase and
@@ -481,21 +481,21 @@ Partial Public Class D3375
         Dim Buck2Byte As Integer
 
         If CheckBoxEN2.Checked Then
-            Buck2Byte = &H80
+            Buck2Byte = BuckENMask
         Else
             Buck2Byte = &H0
         End If
 
         If CheckBoxMode2.Checked Then
-            Buck2Byte = Buck2Byte + &H40
+            Buck2Byte = Buck2Byte + BuckModeMask
         End If
 
         If RadioPhase2_90.Checked Then
-            Buck2Byte = Buck2Byte + &H10
+            Buck2Byte = Buck2Byte + BuckPhase90Mask
         ElseIf RadioPhase2_180.Checked Then
-            Buck2Byte = Buck2Byte + &H20
+            Buck2Byte = Buck2Byte + BuckPhase180Mask
         ElseIf RadioPhase2_270.Checked Then
-            Buck2Byte = Buck2Byte + &H30
+            Buck2Byte = Buck2Byte + BuckPhase270Mask
         End If
 
         Buck2Byte = Buck2Byte + Abs(Buck2DACSlider.Value)
@@ -521,21 +521,21 @@ Partial Public Class D3375
         Dim Buck3Byte As Integer
 
         If CheckBoxEN3.Checked Then
-            Buck3Byte = &H80
+            Buck3Byte = BuckENMask
         Else
             Buck3Byte = &H0
         End If
 
         If CheckBoxMode3.Checked Then
-            Buck3Byte = Buck3Byte + &H40
+            Buck3Byte = Buck3Byte + BuckModeMask
         End If
 
         If RadioPhase3_90.Checked Then
-            Buck3Byte = Buck3Byte + &H10
+            Buck3Byte = Buck3Byte + BuckPhase90Mask
         ElseIf RadioPhase3_180.Checked Then
-            Buck3Byte = Buck3Byte + &H20
+            Buck3Byte = Buck3Byte + BuckPhase180Mask
         ElseIf RadioPhase3_270.Checked Then
-            Buck3Byte = Buck3Byte + &H30
+            Buck3Byte = Buck3Byte + BuckPhase270Mask
         End If
 
         Buck3Byte = Buck3Byte + Abs(Buck3DACSlider.Value)
@@ -561,21 +561,21 @@ Partial Public Class D3375
         Dim Buck4Byte As Integer
 
         If CheckBoxEN4.Checked Then
-            Buck4Byte = &H80
+            Buck4Byte = BuckENMask
         Else
             Buck4Byte = &H0
         End If
 
         If CheckBoxMode4.Checked Then
-            Buck4Byte = Buck4Byte + &H40
+            Buck4Byte = Buck4Byte + BuckModeMask
         End If
 
         If RadioPhase4_90.Checked Then
-            Buck4Byte = Buck4Byte + &H10
+            Buck4Byte = Buck4Byte + BuckPhase90Mask
         ElseIf RadioPhase4_180.Checked Then
-            Buck4Byte = Buck4Byte + &H20
+            Buck4Byte = Buck4Byte + BuckPhase180Mask
         ElseIf RadioPhase4_270.Checked Then
-            Buck4Byte = Buck4Byte + &H30
+            Buck4Byte = Buck4Byte + BuckPhase270Mask
         End If
 
         Buck4Byte = Buck4Byte + Abs(Buck4DACSlider.Value)
@@ -601,21 +601,21 @@ Partial Public Class D3375
         Dim Buck5Byte As Integer
 
         If CheckBoxEN5.Checked Then
-            Buck5Byte = &H80
+            Buck5Byte = BuckENMask
         Else
             Buck5Byte = &H0
         End If
 
         If CheckBoxMode5.Checked Then
-            Buck5Byte = Buck5Byte + &H40
+            Buck5Byte = Buck5Byte + BuckModeMask
         End If
 
         If RadioPhase5_90.Checked Then
-            Buck5Byte = Buck5Byte + &H10
+            Buck5Byte = Buck5Byte + BuckPhase90Mask
         ElseIf RadioPhase5_180.Checked Then
-            Buck5Byte = Buck5Byte + &H20
+            Buck5Byte = Buck5Byte + BuckPhase180Mask
         ElseIf RadioPhase5_270.Checked Then
-            Buck5Byte = Buck5Byte + &H30
+            Buck5Byte = Buck5Byte + BuckPhase270Mask
         End If
 
         Buck5Byte = Buck5Byte + Abs(Buck5DACSlider.Value)
@@ -641,21 +641,21 @@ Partial Public Class D3375
         Dim Buck6Byte As Integer
 
         If CheckBoxEN6.Checked Then
-            Buck6Byte = &H80
+            Buck6Byte = BuckENMask
         Else
             Buck6Byte = &H0
         End If
 
         If CheckBoxMode6.Checked Then
-            Buck6Byte = Buck6Byte + &H40
+            Buck6Byte = Buck6Byte + BuckModeMask
         End If
 
         If RadioPhase6_90.Checked Then
-            Buck6Byte = Buck6Byte + &H10
+            Buck6Byte = Buck6Byte + BuckPhase90Mask
         ElseIf RadioPhase6_180.Checked Then
-            Buck6Byte = Buck6Byte + &H20
+            Buck6Byte = Buck6Byte + BuckPhase180Mask
         ElseIf RadioPhase6_270.Checked Then
-            Buck6Byte = Buck6Byte + &H30
+            Buck6Byte = Buck6Byte + BuckPhase270Mask
         End If
 
         Buck6Byte = Buck6Byte + Abs(Buck6DACSlider.Value)
@@ -681,21 +681,21 @@ Partial Public Class D3375
         Dim Buck7Byte As Integer
 
         If CheckBoxEN7.Checked Then
-            Buck7Byte = &H80
+            Buck7Byte = BuckENMask
         Else
             Buck7Byte = &H0
         End If
 
         If CheckBoxMode7.Checked Then
-            Buck7Byte = Buck7Byte + &H40
+            Buck7Byte = Buck7Byte + BuckModeMask
         End If
 
         If RadioPhase7_90.Checked Then
-            Buck7Byte = Buck7Byte + &H10
+            Buck7Byte = Buck7Byte + BuckPhase90Mask
         ElseIf RadioPhase7_180.Checked Then
-            Buck7Byte = Buck7Byte + &H20
+            Buck7Byte = Buck7Byte + BuckPhase180Mask
         ElseIf RadioPhase7_270.Checked Then
-            Buck7Byte = Buck7Byte + &H30
+            Buck7Byte = Buck7Byte + BuckPhase270Mask
         End If
 
         Buck7Byte = Buck7Byte + Abs(Buck7DACSlider.Value)
@@ -721,21 +721,21 @@ Partial Public Class D3375
         Dim Buck8Byte As Integer
 
         If CheckBoxEN8.Checked Then
-            Buck8Byte = &H80
+            Buck8Byte = BuckENMask
         Else
             Buck8Byte = &H0
         End If
 
         If CheckBoxMode8.Checked Then
-            Buck8Byte = Buck8Byte + &H40
+            Buck8Byte = Buck8Byte + BuckModeMask
         End If
 
         If RadioPhase8_90.Checked Then
-            Buck8Byte = Buck8Byte + &H10
+            Buck8Byte = Buck8Byte + BuckPhase90Mask
         ElseIf RadioPhase8_180.Checked Then
-            Buck8Byte = Buck8Byte + &H20
+            Buck8Byte = Buck8Byte + BuckPhase180Mask
         ElseIf RadioPhase8_270.Checked Then
-            Buck8Byte = Buck8Byte + &H30
+            Buck8Byte = Buck8Byte + BuckPhase270Mask
         End If
 
         Buck8Byte = Buck8Byte + Abs(Buck8DACSlider.Value)
