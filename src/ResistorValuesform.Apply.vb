@@ -438,46 +438,46 @@ Partial Public Class ResistorValuesform
 	''' the checkboxes directly, so an unapplied checkbox change is saved while unapplied resistor
 	''' edits are not.
 	''' </summary>
-	Public Sub StoreCurrentResistorValues(ByVal SaveArray As D3375.OBDEREN3375PersistentData)
-		SaveArray.RupB1 = RupB1
-		SaveArray.RloB1 = RloB1
-		SaveArray.RupB2 = RupB2
-		SaveArray.RloB2 = RloB2
-		SaveArray.RupB3 = RupB3
-		SaveArray.RloB3 = RloB3
-		SaveArray.RupB4 = RupB4
-		SaveArray.RloB4 = RloB4
-		SaveArray.RupB5 = RupB5
-		SaveArray.RloB5 = RloB5
-		SaveArray.RupB6 = RupB6
-		SaveArray.RloB6 = RloB6
-		SaveArray.RupB7 = RupB7
-		SaveArray.RloB7 = RloB7
-		SaveArray.RupB8 = RupB8
-		SaveArray.RloB8 = RloB8
-		SaveArray.RupB1trnc = RupB1trnc
-		SaveArray.RloB1trnc = RloB1trnc
-		SaveArray.RupB2trnc = RupB2trnc
-		SaveArray.RloB2trnc = RloB2trnc
-		SaveArray.RupB3trnc = RupB3trnc
-		SaveArray.RloB3trnc = RloB3trnc
-		SaveArray.RupB4trnc = RupB4trnc
-		SaveArray.RloB4trnc = RloB4trnc
-		SaveArray.RupB5trnc = RupB5trnc
-		SaveArray.RloB5trnc = RloB5trnc
-		SaveArray.RupB6trnc = RupB6trnc
-		SaveArray.RloB6trnc = RloB6trnc
-		SaveArray.RupB7trnc = RupB7trnc
-		SaveArray.RloB7trnc = RloB7trnc
-		SaveArray.RupB8trnc = RupB8trnc
-		SaveArray.RloB8trnc = RloB8trnc
-		SaveArray.Slave2 = CheckSlave2.Checked
-		SaveArray.Slave3 = CheckSlave3.Checked
-		SaveArray.Slave4 = CheckSlave4.Checked
-		SaveArray.Slave5 = CheckSlave5.Checked
-		SaveArray.Slave6 = CheckSlave6.Checked
-		SaveArray.Slave7 = CheckSlave7.Checked
-		SaveArray.Slave8 = CheckSlave8.Checked
+	Public Sub StoreCurrentResistorValues(ByVal SaveData As D3375.OBDEREN3375PersistentData)
+		SaveData.RupB1 = RupB1
+		SaveData.RloB1 = RloB1
+		SaveData.RupB2 = RupB2
+		SaveData.RloB2 = RloB2
+		SaveData.RupB3 = RupB3
+		SaveData.RloB3 = RloB3
+		SaveData.RupB4 = RupB4
+		SaveData.RloB4 = RloB4
+		SaveData.RupB5 = RupB5
+		SaveData.RloB5 = RloB5
+		SaveData.RupB6 = RupB6
+		SaveData.RloB6 = RloB6
+		SaveData.RupB7 = RupB7
+		SaveData.RloB7 = RloB7
+		SaveData.RupB8 = RupB8
+		SaveData.RloB8 = RloB8
+		SaveData.RupB1trnc = RupB1trnc
+		SaveData.RloB1trnc = RloB1trnc
+		SaveData.RupB2trnc = RupB2trnc
+		SaveData.RloB2trnc = RloB2trnc
+		SaveData.RupB3trnc = RupB3trnc
+		SaveData.RloB3trnc = RloB3trnc
+		SaveData.RupB4trnc = RupB4trnc
+		SaveData.RloB4trnc = RloB4trnc
+		SaveData.RupB5trnc = RupB5trnc
+		SaveData.RloB5trnc = RloB5trnc
+		SaveData.RupB6trnc = RupB6trnc
+		SaveData.RloB6trnc = RloB6trnc
+		SaveData.RupB7trnc = RupB7trnc
+		SaveData.RloB7trnc = RloB7trnc
+		SaveData.RupB8trnc = RupB8trnc
+		SaveData.RloB8trnc = RloB8trnc
+		SaveData.Slave2 = CheckSlave2.Checked
+		SaveData.Slave3 = CheckSlave3.Checked
+		SaveData.Slave4 = CheckSlave4.Checked
+		SaveData.Slave5 = CheckSlave5.Checked
+		SaveData.Slave6 = CheckSlave6.Checked
+		SaveData.Slave7 = CheckSlave7.Checked
+		SaveData.Slave8 = CheckSlave8.Checked
 	End Sub
 	
 	
