@@ -375,16 +375,16 @@ Partial Class D3375
         Me.InterruptFlag.Text = "NO INTERRUPT"
         Me.InterruptFlag.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Button1
+        'SaveButton
         '
-        Me.Button1.Location = New System.Drawing.Point(485, 11)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(2)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(100, 50)
-        Me.Button1.TabIndex = 87
-        Me.Button1.Text = "Save" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Resistor Values"
-        Me.ToolTip1.SetToolTip(Me.Button1, "Saves the resistor values for the next start.")
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.SaveButton.Location = New System.Drawing.Point(485, 11)
+        Me.SaveButton.Margin = New System.Windows.Forms.Padding(2)
+        Me.SaveButton.Name = "SaveButton"
+        Me.SaveButton.Size = New System.Drawing.Size(100, 50)
+        Me.SaveButton.TabIndex = 87
+        Me.SaveButton.Text = "Save" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Resistor Values"
+        Me.ToolTip1.SetToolTip(Me.SaveButton, "Saves the resistor values for the next start.")
+        Me.SaveButton.UseVisualStyleBackColor = True
         '
         'GroupBuck2
         '

@@ -13,7 +13,7 @@ Partial Class D3375
     Public WithEvents comClearInterrupt As System.Windows.Forms.Button
     Public WithEvents InterruptFlag As System.Windows.Forms.Label
     Friend WithEvents CheckBoxEN1 As System.Windows.Forms.CheckBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents SaveButton As System.Windows.Forms.Button
     Public WithEvents Buck1DACSlider As System.Windows.Forms.VScrollBar
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents CheckBoxMode1 As System.Windows.Forms.CheckBox

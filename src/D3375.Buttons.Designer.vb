@@ -201,7 +201,7 @@ Partial Class D3375
         Me.Controls.Add(Me.GroupBuck4)
         Me.Controls.Add(Me.GroupBuck3)
         Me.Controls.Add(Me.GroupBuck2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.SaveButton)
         Me.Controls.Add(Me.comClearInterrupt)
         Me.Controls.Add(Me.InterruptFlag)
         Me.Controls.Add(Me.cmdQSView)

@@ -72,7 +72,7 @@ Partial Public Class D3375
     End Sub
 
     'Saves the resistor values in force as XML, where the next start reads them
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Dim SaveData As New OBDEREN3375PersistentData
         ResistorValuesform.StoreCurrentResistorValues(SaveData)
         Dim Serializer As New Xml.Serialization.XmlSerializer(GetType(OBDEREN3375PersistentData))

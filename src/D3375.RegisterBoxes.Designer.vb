@@ -72,7 +72,7 @@ Partial Class D3375
         Me.Label15 = New System.Windows.Forms.Label()
         Me.comClearInterrupt = New System.Windows.Forms.Button()
         Me.InterruptFlag = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.SaveButton = New System.Windows.Forms.Button()
         Me.GroupBuck2 = New System.Windows.Forms.GroupBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label49 = New System.Windows.Forms.Label()

@@ -100,7 +100,7 @@ Public Class ResistorValuesTests
         Dialog.RupB4val.Text = "800"
         Dialog.CheckSlave5.Checked = True
         Dialog.cmdOK.PerformClick()
-        Form.Button1.PerformClick()
+        Form.SaveButton.PerformClick()
         Assert.AreEqual(1, IO.Directory.GetFiles(AppData, "*.xml").Length)
 
         Forms.ResistorValuesform = Nothing
