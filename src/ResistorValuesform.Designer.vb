@@ -3,12 +3,12 @@ Partial Class ResistorValuesform
 
     Friend WithEvents OvalShape1 As Microsoft.VisualBasic.PowerPacks.OvalShape
     Friend WithEvents RestoreRdefaults As System.Windows.Forms.Button
-    Public WithEvents SensumLDO1Label As System.Windows.Forms.Label
-    Public WithEvents RloLDO1senslabel As System.Windows.Forms.Label
-    Public WithEvents RupLDO1senslabel As System.Windows.Forms.Label
-    Public WithEvents SensumBBLabel As System.Windows.Forms.Label
-    Public WithEvents RloBBsenslabel As System.Windows.Forms.Label
-    Public WithEvents RupBBsenslabel As System.Windows.Forms.Label
+    Public WithEvents SensumB5Label As System.Windows.Forms.Label
+    Public WithEvents RloB5senslabel As System.Windows.Forms.Label
+    Public WithEvents RupB5senslabel As System.Windows.Forms.Label
+    Public WithEvents SensumB4Label As System.Windows.Forms.Label
+    Public WithEvents RloB4senslabel As System.Windows.Forms.Label
+    Public WithEvents RupB4senslabel As System.Windows.Forms.Label
     Public WithEvents SensumB3Label As System.Windows.Forms.Label
     Public WithEvents RloB3senslabel As System.Windows.Forms.Label
     Public WithEvents RupB3senslabel As System.Windows.Forms.Label
@@ -17,7 +17,7 @@ Partial Class ResistorValuesform
     Public WithEvents RupB2senslabel As System.Windows.Forms.Label
     Public WithEvents SensumB1Label As System.Windows.Forms.Label
     Public WithEvents RloB1senslabel As System.Windows.Forms.Label
-    Public WithEvents RTopB1senslabel As System.Windows.Forms.Label
+    Public WithEvents RupB1senslabel As System.Windows.Forms.Label
     Public WithEvents RloB1tollabel As System.Windows.Forms.Label
     Public WithEvents RloB1vallabel As System.Windows.Forms.Label
     Public WithEvents RupB1tollabel As System.Windows.Forms.Label
@@ -30,14 +30,14 @@ Partial Class ResistorValuesform
     Public WithEvents RloB3vallabel As System.Windows.Forms.Label
     Public WithEvents RupB3tollabel As System.Windows.Forms.Label
     Public WithEvents RupB3vallabel As System.Windows.Forms.Label
-    Public WithEvents RloBBtollabel As System.Windows.Forms.Label
-    Public WithEvents RloBBvallabel As System.Windows.Forms.Label
-    Public WithEvents RupBBtollabel As System.Windows.Forms.Label
-    Public WithEvents RupBBvallabel As System.Windows.Forms.Label
-    Public WithEvents RloLDO1tollabel As System.Windows.Forms.Label
-    Public WithEvents RloLDO1vallabel As System.Windows.Forms.Label
-    Public WithEvents RupLDO1tollabel As System.Windows.Forms.Label
-    Public WithEvents RupLDO1vallabel As System.Windows.Forms.Label
+    Public WithEvents RloB4tollabel As System.Windows.Forms.Label
+    Public WithEvents RloB4vallabel As System.Windows.Forms.Label
+    Public WithEvents RupB4tollabel As System.Windows.Forms.Label
+    Public WithEvents RupB4vallabel As System.Windows.Forms.Label
+    Public WithEvents RloB5tollabel As System.Windows.Forms.Label
+    Public WithEvents RloB5vallabel As System.Windows.Forms.Label
+    Public WithEvents RupB5tollabel As System.Windows.Forms.Label
+    Public WithEvents RupB5vallabel As System.Windows.Forms.Label
     Public WithEvents RloB5tol As System.Windows.Forms.TextBox
     Public WithEvents RloB5val As System.Windows.Forms.TextBox
     Public WithEvents RupB5tol As System.Windows.Forms.TextBox
@@ -81,14 +81,14 @@ Partial Class ResistorValuesform
     Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
     Public WithEvents RloB6tol As System.Windows.Forms.TextBox
-    Public WithEvents RupLDO2senslabel As System.Windows.Forms.Label
-    Public WithEvents SensumLDO2Label As System.Windows.Forms.Label
-    Public WithEvents RloLDO2vallabel As System.Windows.Forms.Label
+    Public WithEvents RupB6senslabel As System.Windows.Forms.Label
+    Public WithEvents SensumB6Label As System.Windows.Forms.Label
+    Public WithEvents RloB6vallabel As System.Windows.Forms.Label
     Public WithEvents RloB6val As System.Windows.Forms.TextBox
-    Public WithEvents RupLDO2tollabel As System.Windows.Forms.Label
+    Public WithEvents RupB6tollabel As System.Windows.Forms.Label
     Public WithEvents B1SenSumLabel As System.Windows.Forms.Label
-    Public WithEvents RloLDO2tollabel As System.Windows.Forms.Label
+    Public WithEvents RloB6tollabel As System.Windows.Forms.Label
     Public WithEvents RupB6tol As System.Windows.Forms.TextBox
-    Public WithEvents RupLDO2vallabel As System.Windows.Forms.Label
+    Public WithEvents RupB6vallabel As System.Windows.Forms.Label
     Public WithEvents B1RloTolLabel As System.Windows.Forms.Label
 End Class

@@ -19,7 +19,7 @@ Partial Class ResistorValuesform
         Me.TabPage8 = New System.Windows.Forms.TabPage()
         Me.RupB1vallabel = New System.Windows.Forms.Label()
         Me.RupB1tollabel = New System.Windows.Forms.Label()
-        Me.RTopB1senslabel = New System.Windows.Forms.Label()
+        Me.RupB1senslabel = New System.Windows.Forms.Label()
         Me.RloB1vallabel = New System.Windows.Forms.Label()
         Me.RloB1tollabel = New System.Windows.Forms.Label()
         Me.RloB1senslabel = New System.Windows.Forms.Label()
@@ -61,13 +61,13 @@ Partial Class ResistorValuesform
         Me.RloB3sens = New System.Windows.Forms.TextBox()
         Me.SenssumB3 = New System.Windows.Forms.TextBox()
         Me.CheckSlave3 = New System.Windows.Forms.CheckBox()
-        Me.RupBBvallabel = New System.Windows.Forms.Label()
-        Me.RupBBtollabel = New System.Windows.Forms.Label()
-        Me.RupBBsenslabel = New System.Windows.Forms.Label()
-        Me.RloBBvallabel = New System.Windows.Forms.Label()
-        Me.RloBBtollabel = New System.Windows.Forms.Label()
-        Me.RloBBsenslabel = New System.Windows.Forms.Label()
-        Me.SensumBBLabel = New System.Windows.Forms.Label()
+        Me.RupB4vallabel = New System.Windows.Forms.Label()
+        Me.RupB4tollabel = New System.Windows.Forms.Label()
+        Me.RupB4senslabel = New System.Windows.Forms.Label()
+        Me.RloB4vallabel = New System.Windows.Forms.Label()
+        Me.RloB4tollabel = New System.Windows.Forms.Label()
+        Me.RloB4senslabel = New System.Windows.Forms.Label()
+        Me.SensumB4Label = New System.Windows.Forms.Label()
         Me.RupB4val = New System.Windows.Forms.TextBox()
         Me.RupB4tol = New System.Windows.Forms.TextBox()
         Me.RupB4sens = New System.Windows.Forms.TextBox()
@@ -76,13 +76,13 @@ Partial Class ResistorValuesform
         Me.RloB4sens = New System.Windows.Forms.TextBox()
         Me.SenssumB4 = New System.Windows.Forms.TextBox()
         Me.CheckSlave4 = New System.Windows.Forms.CheckBox()
-        Me.RupLDO1vallabel = New System.Windows.Forms.Label()
-        Me.RupLDO1tollabel = New System.Windows.Forms.Label()
-        Me.RupLDO1senslabel = New System.Windows.Forms.Label()
-        Me.RloLDO1vallabel = New System.Windows.Forms.Label()
-        Me.RloLDO1tollabel = New System.Windows.Forms.Label()
-        Me.RloLDO1senslabel = New System.Windows.Forms.Label()
-        Me.SensumLDO1Label = New System.Windows.Forms.Label()
+        Me.RupB5vallabel = New System.Windows.Forms.Label()
+        Me.RupB5tollabel = New System.Windows.Forms.Label()
+        Me.RupB5senslabel = New System.Windows.Forms.Label()
+        Me.RloB5vallabel = New System.Windows.Forms.Label()
+        Me.RloB5tollabel = New System.Windows.Forms.Label()
+        Me.RloB5senslabel = New System.Windows.Forms.Label()
+        Me.SensumB5Label = New System.Windows.Forms.Label()
         Me.RupB5val = New System.Windows.Forms.TextBox()
         Me.RupB5tol = New System.Windows.Forms.TextBox()
         Me.RupB5sens = New System.Windows.Forms.TextBox()
@@ -91,13 +91,13 @@ Partial Class ResistorValuesform
         Me.RloB5sens = New System.Windows.Forms.TextBox()
         Me.SenssumB5 = New System.Windows.Forms.TextBox()
         Me.CheckSlave5 = New System.Windows.Forms.CheckBox()
-        Me.RupLDO2vallabel = New System.Windows.Forms.Label()
-        Me.RupLDO2tollabel = New System.Windows.Forms.Label()
-        Me.RupLDO2senslabel = New System.Windows.Forms.Label()
-        Me.RloLDO2vallabel = New System.Windows.Forms.Label()
-        Me.RloLDO2tollabel = New System.Windows.Forms.Label()
-        Me.RloLDO2senslabel = New System.Windows.Forms.Label()
-        Me.SensumLDO2Label = New System.Windows.Forms.Label()
+        Me.RupB6vallabel = New System.Windows.Forms.Label()
+        Me.RupB6tollabel = New System.Windows.Forms.Label()
+        Me.RupB6senslabel = New System.Windows.Forms.Label()
+        Me.RloB6vallabel = New System.Windows.Forms.Label()
+        Me.RloB6tollabel = New System.Windows.Forms.Label()
+        Me.RloB6senslabel = New System.Windows.Forms.Label()
+        Me.SensumB6Label = New System.Windows.Forms.Label()
         Me.RupB6val = New System.Windows.Forms.TextBox()
         Me.RupB6tol = New System.Windows.Forms.TextBox()
         Me.RupB6sens = New System.Windows.Forms.TextBox()
@@ -172,7 +172,7 @@ Partial Class ResistorValuesform
         '
         Me.TabPage1.Controls.Add(Me.RupB1vallabel)
         Me.TabPage1.Controls.Add(Me.RupB1tollabel)
-        Me.TabPage1.Controls.Add(Me.RTopB1senslabel)
+        Me.TabPage1.Controls.Add(Me.RupB1senslabel)
         Me.TabPage1.Controls.Add(Me.RloB1vallabel)
         Me.TabPage1.Controls.Add(Me.RloB1tollabel)
         Me.TabPage1.Controls.Add(Me.RloB1senslabel)
@@ -207,13 +207,13 @@ Partial Class ResistorValuesform
         Me.RupB1tollabel.TabIndex = 21
         Me.RupB1tollabel.Text = "Rup Tol (%)"
         '
-        'RTopB1senslabel
+        'RupB1senslabel
         '
-        Me.RTopB1senslabel.Location = New System.Drawing.Point(250, 12)
-        Me.RTopB1senslabel.Name = "RTopB1senslabel"
-        Me.RTopB1senslabel.Size = New System.Drawing.Size(110, 18)
-        Me.RTopB1senslabel.TabIndex = 22
-        Me.RTopB1senslabel.Text = "Rup Sens"
+        Me.RupB1senslabel.Location = New System.Drawing.Point(250, 12)
+        Me.RupB1senslabel.Name = "RupB1senslabel"
+        Me.RupB1senslabel.Size = New System.Drawing.Size(110, 18)
+        Me.RupB1senslabel.TabIndex = 22
+        Me.RupB1senslabel.Text = "Rup Sens"
         '
         'RloB1vallabel
         '
@@ -583,13 +583,13 @@ Partial Class ResistorValuesform
         '
         'TabPage4
         '
-        Me.TabPage4.Controls.Add(Me.RupBBvallabel)
-        Me.TabPage4.Controls.Add(Me.RupBBtollabel)
-        Me.TabPage4.Controls.Add(Me.RupBBsenslabel)
-        Me.TabPage4.Controls.Add(Me.RloBBvallabel)
-        Me.TabPage4.Controls.Add(Me.RloBBtollabel)
-        Me.TabPage4.Controls.Add(Me.RloBBsenslabel)
-        Me.TabPage4.Controls.Add(Me.SensumBBLabel)
+        Me.TabPage4.Controls.Add(Me.RupB4vallabel)
+        Me.TabPage4.Controls.Add(Me.RupB4tollabel)
+        Me.TabPage4.Controls.Add(Me.RupB4senslabel)
+        Me.TabPage4.Controls.Add(Me.RloB4vallabel)
+        Me.TabPage4.Controls.Add(Me.RloB4tollabel)
+        Me.TabPage4.Controls.Add(Me.RloB4senslabel)
+        Me.TabPage4.Controls.Add(Me.SensumB4Label)
         Me.TabPage4.Controls.Add(Me.RupB4val)
         Me.TabPage4.Controls.Add(Me.RupB4tol)
         Me.TabPage4.Controls.Add(Me.RupB4sens)
@@ -605,61 +605,61 @@ Partial Class ResistorValuesform
         Me.TabPage4.Text = "Output 4"
         Me.TabPage4.UseVisualStyleBackColor = True
         '
-        'RupBBvallabel
+        'RupB4vallabel
         '
-        Me.RupBBvallabel.Location = New System.Drawing.Point(10, 12)
-        Me.RupBBvallabel.Name = "RupBBvallabel"
-        Me.RupBBvallabel.Size = New System.Drawing.Size(110, 18)
-        Me.RupBBvallabel.TabIndex = 20
-        Me.RupBBvallabel.Text = "Rup (Ohm)"
+        Me.RupB4vallabel.Location = New System.Drawing.Point(10, 12)
+        Me.RupB4vallabel.Name = "RupB4vallabel"
+        Me.RupB4vallabel.Size = New System.Drawing.Size(110, 18)
+        Me.RupB4vallabel.TabIndex = 20
+        Me.RupB4vallabel.Text = "Rup (Ohm)"
         '
-        'RupBBtollabel
+        'RupB4tollabel
         '
-        Me.RupBBtollabel.Location = New System.Drawing.Point(130, 12)
-        Me.RupBBtollabel.Name = "RupBBtollabel"
-        Me.RupBBtollabel.Size = New System.Drawing.Size(110, 18)
-        Me.RupBBtollabel.TabIndex = 21
-        Me.RupBBtollabel.Text = "Rup Tol (%)"
+        Me.RupB4tollabel.Location = New System.Drawing.Point(130, 12)
+        Me.RupB4tollabel.Name = "RupB4tollabel"
+        Me.RupB4tollabel.Size = New System.Drawing.Size(110, 18)
+        Me.RupB4tollabel.TabIndex = 21
+        Me.RupB4tollabel.Text = "Rup Tol (%)"
         '
-        'RupBBsenslabel
+        'RupB4senslabel
         '
-        Me.RupBBsenslabel.Location = New System.Drawing.Point(250, 12)
-        Me.RupBBsenslabel.Name = "RupBBsenslabel"
-        Me.RupBBsenslabel.Size = New System.Drawing.Size(110, 18)
-        Me.RupBBsenslabel.TabIndex = 22
-        Me.RupBBsenslabel.Text = "Rup Sens"
+        Me.RupB4senslabel.Location = New System.Drawing.Point(250, 12)
+        Me.RupB4senslabel.Name = "RupB4senslabel"
+        Me.RupB4senslabel.Size = New System.Drawing.Size(110, 18)
+        Me.RupB4senslabel.TabIndex = 22
+        Me.RupB4senslabel.Text = "Rup Sens"
         '
-        'RloBBvallabel
+        'RloB4vallabel
         '
-        Me.RloBBvallabel.Location = New System.Drawing.Point(10, 68)
-        Me.RloBBvallabel.Name = "RloBBvallabel"
-        Me.RloBBvallabel.Size = New System.Drawing.Size(110, 18)
-        Me.RloBBvallabel.TabIndex = 23
-        Me.RloBBvallabel.Text = "Rlo (Ohm)"
+        Me.RloB4vallabel.Location = New System.Drawing.Point(10, 68)
+        Me.RloB4vallabel.Name = "RloB4vallabel"
+        Me.RloB4vallabel.Size = New System.Drawing.Size(110, 18)
+        Me.RloB4vallabel.TabIndex = 23
+        Me.RloB4vallabel.Text = "Rlo (Ohm)"
         '
-        'RloBBtollabel
+        'RloB4tollabel
         '
-        Me.RloBBtollabel.Location = New System.Drawing.Point(130, 68)
-        Me.RloBBtollabel.Name = "RloBBtollabel"
-        Me.RloBBtollabel.Size = New System.Drawing.Size(110, 18)
-        Me.RloBBtollabel.TabIndex = 24
-        Me.RloBBtollabel.Text = "Rlo Tol (%)"
+        Me.RloB4tollabel.Location = New System.Drawing.Point(130, 68)
+        Me.RloB4tollabel.Name = "RloB4tollabel"
+        Me.RloB4tollabel.Size = New System.Drawing.Size(110, 18)
+        Me.RloB4tollabel.TabIndex = 24
+        Me.RloB4tollabel.Text = "Rlo Tol (%)"
         '
-        'RloBBsenslabel
+        'RloB4senslabel
         '
-        Me.RloBBsenslabel.Location = New System.Drawing.Point(250, 68)
-        Me.RloBBsenslabel.Name = "RloBBsenslabel"
-        Me.RloBBsenslabel.Size = New System.Drawing.Size(110, 18)
-        Me.RloBBsenslabel.TabIndex = 25
-        Me.RloBBsenslabel.Text = "Rlo Sens"
+        Me.RloB4senslabel.Location = New System.Drawing.Point(250, 68)
+        Me.RloB4senslabel.Name = "RloB4senslabel"
+        Me.RloB4senslabel.Size = New System.Drawing.Size(110, 18)
+        Me.RloB4senslabel.TabIndex = 25
+        Me.RloB4senslabel.Text = "Rlo Sens"
         '
-        'SensumBBLabel
+        'SensumB4Label
         '
-        Me.SensumBBLabel.Location = New System.Drawing.Point(250, 124)
-        Me.SensumBBLabel.Name = "SensumBBLabel"
-        Me.SensumBBLabel.Size = New System.Drawing.Size(110, 18)
-        Me.SensumBBLabel.TabIndex = 26
-        Me.SensumBBLabel.Text = "Sens Sum"
+        Me.SensumB4Label.Location = New System.Drawing.Point(250, 124)
+        Me.SensumB4Label.Name = "SensumB4Label"
+        Me.SensumB4Label.Size = New System.Drawing.Size(110, 18)
+        Me.SensumB4Label.TabIndex = 26
+        Me.SensumB4Label.Text = "Sens Sum"
         '
         'RupB4val
         '
@@ -724,13 +724,13 @@ Partial Class ResistorValuesform
         '
         'TabPage5
         '
-        Me.TabPage5.Controls.Add(Me.RupLDO1vallabel)
-        Me.TabPage5.Controls.Add(Me.RupLDO1tollabel)
-        Me.TabPage5.Controls.Add(Me.RupLDO1senslabel)
-        Me.TabPage5.Controls.Add(Me.RloLDO1vallabel)
-        Me.TabPage5.Controls.Add(Me.RloLDO1tollabel)
-        Me.TabPage5.Controls.Add(Me.RloLDO1senslabel)
-        Me.TabPage5.Controls.Add(Me.SensumLDO1Label)
+        Me.TabPage5.Controls.Add(Me.RupB5vallabel)
+        Me.TabPage5.Controls.Add(Me.RupB5tollabel)
+        Me.TabPage5.Controls.Add(Me.RupB5senslabel)
+        Me.TabPage5.Controls.Add(Me.RloB5vallabel)
+        Me.TabPage5.Controls.Add(Me.RloB5tollabel)
+        Me.TabPage5.Controls.Add(Me.RloB5senslabel)
+        Me.TabPage5.Controls.Add(Me.SensumB5Label)
         Me.TabPage5.Controls.Add(Me.RupB5val)
         Me.TabPage5.Controls.Add(Me.RupB5tol)
         Me.TabPage5.Controls.Add(Me.RupB5sens)
@@ -746,61 +746,61 @@ Partial Class ResistorValuesform
         Me.TabPage5.Text = "Output 5"
         Me.TabPage5.UseVisualStyleBackColor = True
         '
-        'RupLDO1vallabel
+        'RupB5vallabel
         '
-        Me.RupLDO1vallabel.Location = New System.Drawing.Point(10, 12)
-        Me.RupLDO1vallabel.Name = "RupLDO1vallabel"
-        Me.RupLDO1vallabel.Size = New System.Drawing.Size(110, 18)
-        Me.RupLDO1vallabel.TabIndex = 20
-        Me.RupLDO1vallabel.Text = "Rup (Ohm)"
+        Me.RupB5vallabel.Location = New System.Drawing.Point(10, 12)
+        Me.RupB5vallabel.Name = "RupB5vallabel"
+        Me.RupB5vallabel.Size = New System.Drawing.Size(110, 18)
+        Me.RupB5vallabel.TabIndex = 20
+        Me.RupB5vallabel.Text = "Rup (Ohm)"
         '
-        'RupLDO1tollabel
+        'RupB5tollabel
         '
-        Me.RupLDO1tollabel.Location = New System.Drawing.Point(130, 12)
-        Me.RupLDO1tollabel.Name = "RupLDO1tollabel"
-        Me.RupLDO1tollabel.Size = New System.Drawing.Size(110, 18)
-        Me.RupLDO1tollabel.TabIndex = 21
-        Me.RupLDO1tollabel.Text = "Rup Tol (%)"
+        Me.RupB5tollabel.Location = New System.Drawing.Point(130, 12)
+        Me.RupB5tollabel.Name = "RupB5tollabel"
+        Me.RupB5tollabel.Size = New System.Drawing.Size(110, 18)
+        Me.RupB5tollabel.TabIndex = 21
+        Me.RupB5tollabel.Text = "Rup Tol (%)"
         '
-        'RupLDO1senslabel
+        'RupB5senslabel
         '
-        Me.RupLDO1senslabel.Location = New System.Drawing.Point(250, 12)
-        Me.RupLDO1senslabel.Name = "RupLDO1senslabel"
-        Me.RupLDO1senslabel.Size = New System.Drawing.Size(110, 18)
-        Me.RupLDO1senslabel.TabIndex = 22
-        Me.RupLDO1senslabel.Text = "Rup Sens"
+        Me.RupB5senslabel.Location = New System.Drawing.Point(250, 12)
+        Me.RupB5senslabel.Name = "RupB5senslabel"
+        Me.RupB5senslabel.Size = New System.Drawing.Size(110, 18)
+        Me.RupB5senslabel.TabIndex = 22
+        Me.RupB5senslabel.Text = "Rup Sens"
         '
-        'RloLDO1vallabel
+        'RloB5vallabel
         '
-        Me.RloLDO1vallabel.Location = New System.Drawing.Point(10, 68)
-        Me.RloLDO1vallabel.Name = "RloLDO1vallabel"
-        Me.RloLDO1vallabel.Size = New System.Drawing.Size(110, 18)
-        Me.RloLDO1vallabel.TabIndex = 23
-        Me.RloLDO1vallabel.Text = "Rlo (Ohm)"
+        Me.RloB5vallabel.Location = New System.Drawing.Point(10, 68)
+        Me.RloB5vallabel.Name = "RloB5vallabel"
+        Me.RloB5vallabel.Size = New System.Drawing.Size(110, 18)
+        Me.RloB5vallabel.TabIndex = 23
+        Me.RloB5vallabel.Text = "Rlo (Ohm)"
         '
-        'RloLDO1tollabel
+        'RloB5tollabel
         '
-        Me.RloLDO1tollabel.Location = New System.Drawing.Point(130, 68)
-        Me.RloLDO1tollabel.Name = "RloLDO1tollabel"
-        Me.RloLDO1tollabel.Size = New System.Drawing.Size(110, 18)
-        Me.RloLDO1tollabel.TabIndex = 24
-        Me.RloLDO1tollabel.Text = "Rlo Tol (%)"
+        Me.RloB5tollabel.Location = New System.Drawing.Point(130, 68)
+        Me.RloB5tollabel.Name = "RloB5tollabel"
+        Me.RloB5tollabel.Size = New System.Drawing.Size(110, 18)
+        Me.RloB5tollabel.TabIndex = 24
+        Me.RloB5tollabel.Text = "Rlo Tol (%)"
         '
-        'RloLDO1senslabel
+        'RloB5senslabel
         '
-        Me.RloLDO1senslabel.Location = New System.Drawing.Point(250, 68)
-        Me.RloLDO1senslabel.Name = "RloLDO1senslabel"
-        Me.RloLDO1senslabel.Size = New System.Drawing.Size(110, 18)
-        Me.RloLDO1senslabel.TabIndex = 25
-        Me.RloLDO1senslabel.Text = "Rlo Sens"
+        Me.RloB5senslabel.Location = New System.Drawing.Point(250, 68)
+        Me.RloB5senslabel.Name = "RloB5senslabel"
+        Me.RloB5senslabel.Size = New System.Drawing.Size(110, 18)
+        Me.RloB5senslabel.TabIndex = 25
+        Me.RloB5senslabel.Text = "Rlo Sens"
         '
-        'SensumLDO1Label
+        'SensumB5Label
         '
-        Me.SensumLDO1Label.Location = New System.Drawing.Point(250, 124)
-        Me.SensumLDO1Label.Name = "SensumLDO1Label"
-        Me.SensumLDO1Label.Size = New System.Drawing.Size(110, 18)
-        Me.SensumLDO1Label.TabIndex = 26
-        Me.SensumLDO1Label.Text = "Sens Sum"
+        Me.SensumB5Label.Location = New System.Drawing.Point(250, 124)
+        Me.SensumB5Label.Name = "SensumB5Label"
+        Me.SensumB5Label.Size = New System.Drawing.Size(110, 18)
+        Me.SensumB5Label.TabIndex = 26
+        Me.SensumB5Label.Text = "Sens Sum"
         '
         'RupB5val
         '
@@ -865,13 +865,13 @@ Partial Class ResistorValuesform
         '
         'TabPage6
         '
-        Me.TabPage6.Controls.Add(Me.RupLDO2vallabel)
-        Me.TabPage6.Controls.Add(Me.RupLDO2tollabel)
-        Me.TabPage6.Controls.Add(Me.RupLDO2senslabel)
-        Me.TabPage6.Controls.Add(Me.RloLDO2vallabel)
-        Me.TabPage6.Controls.Add(Me.RloLDO2tollabel)
-        Me.TabPage6.Controls.Add(Me.RloLDO2senslabel)
-        Me.TabPage6.Controls.Add(Me.SensumLDO2Label)
+        Me.TabPage6.Controls.Add(Me.RupB6vallabel)
+        Me.TabPage6.Controls.Add(Me.RupB6tollabel)
+        Me.TabPage6.Controls.Add(Me.RupB6senslabel)
+        Me.TabPage6.Controls.Add(Me.RloB6vallabel)
+        Me.TabPage6.Controls.Add(Me.RloB6tollabel)
+        Me.TabPage6.Controls.Add(Me.RloB6senslabel)
+        Me.TabPage6.Controls.Add(Me.SensumB6Label)
         Me.TabPage6.Controls.Add(Me.RupB6val)
         Me.TabPage6.Controls.Add(Me.RupB6tol)
         Me.TabPage6.Controls.Add(Me.RupB6sens)
@@ -887,61 +887,61 @@ Partial Class ResistorValuesform
         Me.TabPage6.Text = "Output 6"
         Me.TabPage6.UseVisualStyleBackColor = True
         '
-        'RupLDO2vallabel
+        'RupB6vallabel
         '
-        Me.RupLDO2vallabel.Location = New System.Drawing.Point(10, 12)
-        Me.RupLDO2vallabel.Name = "RupLDO2vallabel"
-        Me.RupLDO2vallabel.Size = New System.Drawing.Size(110, 18)
-        Me.RupLDO2vallabel.TabIndex = 20
-        Me.RupLDO2vallabel.Text = "Rup (Ohm)"
+        Me.RupB6vallabel.Location = New System.Drawing.Point(10, 12)
+        Me.RupB6vallabel.Name = "RupB6vallabel"
+        Me.RupB6vallabel.Size = New System.Drawing.Size(110, 18)
+        Me.RupB6vallabel.TabIndex = 20
+        Me.RupB6vallabel.Text = "Rup (Ohm)"
         '
-        'RupLDO2tollabel
+        'RupB6tollabel
         '
-        Me.RupLDO2tollabel.Location = New System.Drawing.Point(130, 12)
-        Me.RupLDO2tollabel.Name = "RupLDO2tollabel"
-        Me.RupLDO2tollabel.Size = New System.Drawing.Size(110, 18)
-        Me.RupLDO2tollabel.TabIndex = 21
-        Me.RupLDO2tollabel.Text = "Rup Tol (%)"
+        Me.RupB6tollabel.Location = New System.Drawing.Point(130, 12)
+        Me.RupB6tollabel.Name = "RupB6tollabel"
+        Me.RupB6tollabel.Size = New System.Drawing.Size(110, 18)
+        Me.RupB6tollabel.TabIndex = 21
+        Me.RupB6tollabel.Text = "Rup Tol (%)"
         '
-        'RupLDO2senslabel
+        'RupB6senslabel
         '
-        Me.RupLDO2senslabel.Location = New System.Drawing.Point(250, 12)
-        Me.RupLDO2senslabel.Name = "RupLDO2senslabel"
-        Me.RupLDO2senslabel.Size = New System.Drawing.Size(110, 18)
-        Me.RupLDO2senslabel.TabIndex = 22
-        Me.RupLDO2senslabel.Text = "Rup Sens"
+        Me.RupB6senslabel.Location = New System.Drawing.Point(250, 12)
+        Me.RupB6senslabel.Name = "RupB6senslabel"
+        Me.RupB6senslabel.Size = New System.Drawing.Size(110, 18)
+        Me.RupB6senslabel.TabIndex = 22
+        Me.RupB6senslabel.Text = "Rup Sens"
         '
-        'RloLDO2vallabel
+        'RloB6vallabel
         '
-        Me.RloLDO2vallabel.Location = New System.Drawing.Point(10, 68)
-        Me.RloLDO2vallabel.Name = "RloLDO2vallabel"
-        Me.RloLDO2vallabel.Size = New System.Drawing.Size(110, 18)
-        Me.RloLDO2vallabel.TabIndex = 23
-        Me.RloLDO2vallabel.Text = "Rlo (Ohm)"
+        Me.RloB6vallabel.Location = New System.Drawing.Point(10, 68)
+        Me.RloB6vallabel.Name = "RloB6vallabel"
+        Me.RloB6vallabel.Size = New System.Drawing.Size(110, 18)
+        Me.RloB6vallabel.TabIndex = 23
+        Me.RloB6vallabel.Text = "Rlo (Ohm)"
         '
-        'RloLDO2tollabel
+        'RloB6tollabel
         '
-        Me.RloLDO2tollabel.Location = New System.Drawing.Point(130, 68)
-        Me.RloLDO2tollabel.Name = "RloLDO2tollabel"
-        Me.RloLDO2tollabel.Size = New System.Drawing.Size(110, 18)
-        Me.RloLDO2tollabel.TabIndex = 24
-        Me.RloLDO2tollabel.Text = "Rlo Tol (%)"
+        Me.RloB6tollabel.Location = New System.Drawing.Point(130, 68)
+        Me.RloB6tollabel.Name = "RloB6tollabel"
+        Me.RloB6tollabel.Size = New System.Drawing.Size(110, 18)
+        Me.RloB6tollabel.TabIndex = 24
+        Me.RloB6tollabel.Text = "Rlo Tol (%)"
         '
-        'RloLDO2senslabel
+        'RloB6senslabel
         '
-        Me.RloLDO2senslabel.Location = New System.Drawing.Point(250, 68)
-        Me.RloLDO2senslabel.Name = "RloLDO2senslabel"
-        Me.RloLDO2senslabel.Size = New System.Drawing.Size(110, 18)
-        Me.RloLDO2senslabel.TabIndex = 25
-        Me.RloLDO2senslabel.Text = "Rlo Sens"
+        Me.RloB6senslabel.Location = New System.Drawing.Point(250, 68)
+        Me.RloB6senslabel.Name = "RloB6senslabel"
+        Me.RloB6senslabel.Size = New System.Drawing.Size(110, 18)
+        Me.RloB6senslabel.TabIndex = 25
+        Me.RloB6senslabel.Text = "Rlo Sens"
         '
-        'SensumLDO2Label
+        'SensumB6Label
         '
-        Me.SensumLDO2Label.Location = New System.Drawing.Point(250, 124)
-        Me.SensumLDO2Label.Name = "SensumLDO2Label"
-        Me.SensumLDO2Label.Size = New System.Drawing.Size(110, 18)
-        Me.SensumLDO2Label.TabIndex = 26
-        Me.SensumLDO2Label.Text = "Sens Sum"
+        Me.SensumB6Label.Location = New System.Drawing.Point(250, 124)
+        Me.SensumB6Label.Name = "SensumB6Label"
+        Me.SensumB6Label.Size = New System.Drawing.Size(110, 18)
+        Me.SensumB6Label.TabIndex = 26
+        Me.SensumB6Label.Text = "Sens Sum"
         '
         'RupB6val
         '

@@ -3,7 +3,7 @@ Partial Public Class ResistorValuesform
 
     Public WithEvents RupB6sens As System.Windows.Forms.TextBox
     Public WithEvents RupB6val As System.Windows.Forms.TextBox
-    Public WithEvents RloLDO2senslabel As System.Windows.Forms.Label
+    Public WithEvents RloB6senslabel As System.Windows.Forms.Label
     Public WithEvents B1RupTolLabel As System.Windows.Forms.Label
     Public WithEvents SenssumB6 As System.Windows.Forms.TextBox
     Public WithEvents RloB6sens As System.Windows.Forms.TextBox

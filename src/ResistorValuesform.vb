@@ -17,15 +17,15 @@ Partial Public Class ResistorValuesform
     Public WithEvents B3RupTolLabel As System.Windows.Forms.Label
     Friend WithEvents B3RloTolLabel As System.Windows.Forms.Label
     Friend WithEvents B3SenSumLabel As System.Windows.Forms.Label
-    Friend WithEvents BBRupTolLabel As System.Windows.Forms.Label
-    Friend WithEvents BBRloTolLabel As System.Windows.Forms.Label
-    Friend WithEvents BBSenSumLabel As System.Windows.Forms.Label
-    Friend WithEvents LDO1RupTolLabel As System.Windows.Forms.Label
-    Friend WithEvents LDO1RloTolLabel As System.Windows.Forms.Label
-    Friend WithEvents LDO1SenSumLabel As System.Windows.Forms.Label
-    Friend WithEvents LDO2SenSumLabel As System.Windows.Forms.Label
-    Friend WithEvents LDO2RloTolLabel As System.Windows.Forms.Label
-    Friend WithEvents LDO2RupTolLabel As System.Windows.Forms.Label
+    Friend WithEvents B4RupTolLabel As System.Windows.Forms.Label
+    Friend WithEvents B4RloTolLabel As System.Windows.Forms.Label
+    Friend WithEvents B4SenSumLabel As System.Windows.Forms.Label
+    Friend WithEvents B5RupTolLabel As System.Windows.Forms.Label
+    Friend WithEvents B5RloTolLabel As System.Windows.Forms.Label
+    Friend WithEvents B5SenSumLabel As System.Windows.Forms.Label
+    Friend WithEvents B6SenSumLabel As System.Windows.Forms.Label
+    Friend WithEvents B6RloTolLabel As System.Windows.Forms.Label
+    Friend WithEvents B6RupTolLabel As System.Windows.Forms.Label
     Friend WithEvents TxtVOUTx As System.Windows.Forms.TextBox
     Friend WithEvents cmdApply As System.Windows.Forms.Button
     Friend WithEvents cmdCancel As System.Windows.Forms.Button
