@@ -4,9 +4,6 @@ Partial Class D3375
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'Interface with the DC590B board.
-    Private DC590B As New FTDIinterface()
-
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()

@@ -191,4 +191,5 @@ Partial Public Class D3375
     '   Buffer while a Read sequence is currenly transmitting to I2C
     Dim ReadBusy As Boolean
     '   communication class responsible for translating messages to USB interface
+    Private DC590B As New FTDIinterface()
 End Class
