@@ -327,16 +327,16 @@ Partial Class D3375
         Me.CheckBoxEN1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.CheckBoxEN1.UseVisualStyleBackColor = False
         '
-        'cmdQSView
+        'ResistorValuesButton
         '
-        Me.cmdQSView.Location = New System.Drawing.Point(380, 11)
-        Me.cmdQSView.Margin = New System.Windows.Forms.Padding(2)
-        Me.cmdQSView.Name = "cmdQSView"
-        Me.cmdQSView.Size = New System.Drawing.Size(100, 50)
-        Me.cmdQSView.TabIndex = 85
-        Me.cmdQSView.Text = "Resistor" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Values"
-        Me.ToolTip1.SetToolTip(Me.cmdQSView, "Opens the feedback resistor values of the eight outputs.")
-        Me.cmdQSView.UseVisualStyleBackColor = True
+        Me.ResistorValuesButton.Location = New System.Drawing.Point(380, 11)
+        Me.ResistorValuesButton.Margin = New System.Windows.Forms.Padding(2)
+        Me.ResistorValuesButton.Name = "ResistorValuesButton"
+        Me.ResistorValuesButton.Size = New System.Drawing.Size(100, 50)
+        Me.ResistorValuesButton.TabIndex = 85
+        Me.ResistorValuesButton.Text = "Resistor" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Values"
+        Me.ToolTip1.SetToolTip(Me.ResistorValuesButton, "Opens the feedback resistor values of the eight outputs.")
+        Me.ResistorValuesButton.UseVisualStyleBackColor = True
         '
         'Label15
         '

@@ -7,7 +7,7 @@ Partial Class D3375
     Friend WithEvents RadioPhase1_90 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioPhase1_180 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioPhase1_270 As System.Windows.Forms.RadioButton
-    Public WithEvents cmdQSView As System.Windows.Forms.Button
+    Public WithEvents ResistorValuesButton As System.Windows.Forms.Button
     Public WithEvents Logo As System.Windows.Forms.PictureBox
     Public WithEvents Label15 As System.Windows.Forms.Label
     Public WithEvents comClearInterrupt As System.Windows.Forms.Button

@@ -204,7 +204,7 @@ Partial Class D3375
         Me.Controls.Add(Me.SaveButton)
         Me.Controls.Add(Me.comClearInterrupt)
         Me.Controls.Add(Me.InterruptFlag)
-        Me.Controls.Add(Me.cmdQSView)
+        Me.Controls.Add(Me.ResistorValuesButton)
         Me.Controls.Add(Me.Logo)
         Me.Controls.Add(Me.Label15)
         Me.Controls.Add(Me.GroupBuck1)

@@ -67,7 +67,7 @@ Partial Public Class D3375
     End Sub
 
     'Opens the resistor-values dialog, the default instance whose values the knobs use
-    Private Sub cmdQSView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdQSView.Click
+    Private Sub cmdQSView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResistorValuesButton.Click
         ResistorValuesform.Show()
     End Sub
 

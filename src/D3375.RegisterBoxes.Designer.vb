@@ -68,7 +68,7 @@ Partial Class D3375
         Me.B3NormNomLabel = New System.Windows.Forms.Label()
         Me.RadioPhase1_270 = New System.Windows.Forms.RadioButton()
         Me.CheckBoxEN1 = New System.Windows.Forms.CheckBox()
-        Me.cmdQSView = New System.Windows.Forms.Button()
+        Me.ResistorValuesButton = New System.Windows.Forms.Button()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.comClearInterrupt = New System.Windows.Forms.Button()
         Me.InterruptFlag = New System.Windows.Forms.Label()

@@ -4,7 +4,7 @@ Public Class ResistorValuesTests
     Inherits FormTest
 
     Private Function OpenDialog() As ResistorValuesform
-        Form.cmdQSView.PerformClick()
+        Form.ResistorValuesButton.PerformClick()
         Application.DoEvents()
         Return Forms.ResistorValuesform
     End Function
