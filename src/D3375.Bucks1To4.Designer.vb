@@ -146,12 +146,12 @@ Partial Class D3375
         Me.GroupBuck1.Controls.Add(Me.Buck1VOUTBox)
         Me.GroupBuck1.Controls.Add(Me.Buck1RefBox)
         Me.GroupBuck1.Controls.Add(Me.RadioPhase1_0)
-        Me.GroupBuck1.Controls.Add(Me.B3NormVrefLabel)
+        Me.GroupBuck1.Controls.Add(Me.B1NormVrefLabel)
         Me.GroupBuck1.Controls.Add(Me.CheckBoxMode1)
         Me.GroupBuck1.Controls.Add(Me.RadioPhase1_90)
         Me.GroupBuck1.Controls.Add(Me.RadioPhase1_180)
         Me.GroupBuck1.Controls.Add(Me.Buck1DACSlider)
-        Me.GroupBuck1.Controls.Add(Me.B3NormNomLabel)
+        Me.GroupBuck1.Controls.Add(Me.B1NormNomLabel)
         Me.GroupBuck1.Controls.Add(Me.RadioPhase1_270)
         Me.GroupBuck1.Controls.Add(Me.CheckBoxEN1)
         Me.GroupBuck1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -233,19 +233,19 @@ Partial Class D3375
         Me.RadioPhase1_0.Text = "0"
         Me.RadioPhase1_0.UseVisualStyleBackColor = True
         '
-        'B3NormVrefLabel
+        'B1NormVrefLabel
         '
-        Me.B3NormVrefLabel.BackColor = System.Drawing.Color.Silver
-        Me.B3NormVrefLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.B3NormVrefLabel.Font = New System.Drawing.Font("Arial", 8.4!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.B3NormVrefLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.B3NormVrefLabel.Location = New System.Drawing.Point(4, 418)
-        Me.B3NormVrefLabel.Name = "B3NormVrefLabel"
-        Me.B3NormVrefLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.B3NormVrefLabel.Size = New System.Drawing.Size(52, 18)
-        Me.B3NormVrefLabel.TabIndex = 128
-        Me.B3NormVrefLabel.Text = "VRef1"
-        Me.B3NormVrefLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.B1NormVrefLabel.BackColor = System.Drawing.Color.Silver
+        Me.B1NormVrefLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.B1NormVrefLabel.Font = New System.Drawing.Font("Arial", 8.4!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.B1NormVrefLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.B1NormVrefLabel.Location = New System.Drawing.Point(4, 418)
+        Me.B1NormVrefLabel.Name = "B1NormVrefLabel"
+        Me.B1NormVrefLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.B1NormVrefLabel.Size = New System.Drawing.Size(52, 18)
+        Me.B1NormVrefLabel.TabIndex = 128
+        Me.B1NormVrefLabel.Text = "VRef1"
+        Me.B1NormVrefLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'CheckBoxMode1
         '
@@ -291,19 +291,19 @@ Partial Class D3375
         Me.Buck1DACSlider.TabStop = True
         Me.Buck1DACSlider.Value = -12
         '
-        'B3NormNomLabel
+        'B1NormNomLabel
         '
-        Me.B3NormNomLabel.BackColor = System.Drawing.Color.Silver
-        Me.B3NormNomLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.B3NormNomLabel.Font = New System.Drawing.Font("Arial", 8.4!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.B3NormNomLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.B3NormNomLabel.Location = New System.Drawing.Point(4, 463)
-        Me.B3NormNomLabel.Name = "B3NormNomLabel"
-        Me.B3NormNomLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.B3NormNomLabel.Size = New System.Drawing.Size(55, 17)
-        Me.B3NormNomLabel.TabIndex = 127
-        Me.B3NormNomLabel.Text = "VOUT1"
-        Me.B3NormNomLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.B1NormNomLabel.BackColor = System.Drawing.Color.Silver
+        Me.B1NormNomLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.B1NormNomLabel.Font = New System.Drawing.Font("Arial", 8.4!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.B1NormNomLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.B1NormNomLabel.Location = New System.Drawing.Point(4, 463)
+        Me.B1NormNomLabel.Name = "B1NormNomLabel"
+        Me.B1NormNomLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.B1NormNomLabel.Size = New System.Drawing.Size(55, 17)
+        Me.B1NormNomLabel.TabIndex = 127
+        Me.B1NormNomLabel.Text = "VOUT1"
+        Me.B1NormNomLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'RadioPhase1_270
         '

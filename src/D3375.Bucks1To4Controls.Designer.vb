@@ -19,8 +19,8 @@ Partial Class D3375
     Friend WithEvents CheckBoxMode1 As System.Windows.Forms.CheckBox
     Public WithEvents Buck1VOUTBox As System.Windows.Forms.TextBox
     Public WithEvents Buck1RefBox As System.Windows.Forms.TextBox
-    Public WithEvents B3NormVrefLabel As System.Windows.Forms.Label
-    Public WithEvents B3NormNomLabel As System.Windows.Forms.Label
+    Public WithEvents B1NormVrefLabel As System.Windows.Forms.Label
+    Public WithEvents B1NormNomLabel As System.Windows.Forms.Label
     Friend WithEvents GroupBuck2 As System.Windows.Forms.GroupBox
     Public WithEvents Buck2VOUTBox As System.Windows.Forms.TextBox
     Public WithEvents Buck2RefBox As System.Windows.Forms.TextBox
