@@ -1,4 +1,3 @@
-Imports Microsoft.VisualBasic.PowerPacks
 Imports System.Math
 Imports System.Threading
 Partial Public Class D3375

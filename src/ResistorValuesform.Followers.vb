@@ -1,5 +1,3 @@
-Imports VB = Microsoft.VisualBasic
-
 Partial Public Class ResistorValuesform
     Inherits System.Windows.Forms.Form
 
